@@ -1,0 +1,62 @@
+Partial Class FRM_BERECHNUNG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EG_STELLANTRIEBE As System.Windows.Forms.TextBox
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents EG_Multiset As System.Windows.Forms.TextBox
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents EG_KLEBEBAND As System.Windows.Forms.TextBox
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents EG_Rundprofil As System.Windows.Forms.TextBox
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents EG_TACKERNADELN As System.Windows.Forms.TextBox
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents EG_ESTRICHEMULSION As System.Windows.Forms.TextBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents EG_R7_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R8_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R6_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R5_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R3_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R4_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R2_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R1_HR As System.Windows.Forms.TextBox
+    Friend WithEvents EG_R8_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R7_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R6_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R5_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R4_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R3_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents EG_R2_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents EG_R1_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents EG_12er As System.Windows.Forms.TextBox
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents EG_11er As System.Windows.Forms.TextBox
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents EG_10er As System.Windows.Forms.TextBox
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents EG_9er As System.Windows.Forms.TextBox
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents EG_8er As System.Windows.Forms.TextBox
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents EG_7er As System.Windows.Forms.TextBox
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents EG_6er As System.Windows.Forms.TextBox
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents EG_5er As System.Windows.Forms.TextBox
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+
+End Class

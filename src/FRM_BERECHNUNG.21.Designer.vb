@@ -1,0 +1,60 @@
+Partial Class FRM_BERECHNUNG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OG2_RUNDPROFIL As System.Windows.Forms.TextBox
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents OG2_TACKERNADELN As System.Windows.Forms.TextBox
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents OG2_ESTRICHEMULSION As System.Windows.Forms.TextBox
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents OG2_R7_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R8_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R6_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R5_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R3_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R4_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R2_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R1_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R8_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R7_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R6_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R5_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R4_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R2_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label309 As System.Windows.Forms.Label
+    Friend WithEvents OG2_R1_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents OG2_12er As System.Windows.Forms.TextBox
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents OG2_11er As System.Windows.Forms.TextBox
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents OG2_10er As System.Windows.Forms.TextBox
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents OG2_9er As System.Windows.Forms.TextBox
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents OG2_8er As System.Windows.Forms.TextBox
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents OG2_7er As System.Windows.Forms.TextBox
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents OG2_6er As System.Windows.Forms.TextBox
+    Friend WithEvents Label317 As System.Windows.Forms.Label
+    Friend WithEvents OG2_5er As System.Windows.Forms.TextBox
+    Friend WithEvents Label318 As System.Windows.Forms.Label
+    Friend WithEvents OG2_4er As System.Windows.Forms.TextBox
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents OG2_3er As System.Windows.Forms.TextBox
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents OG2_2er As System.Windows.Forms.TextBox
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents OG2_RANDDÄMMSTREIFEN As System.Windows.Forms.TextBox
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents OG2_FÜHRUNGSBÖGEN As System.Windows.Forms.TextBox
+    Friend WithEvents Label324 As System.Windows.Forms.Label
+    Friend WithEvents OG2_SCHUTZROHR As System.Windows.Forms.TextBox
+    Friend WithEvents Label325 As System.Windows.Forms.Label
+    Friend WithEvents OG2_FUGENSCHUTZPROFIL As System.Windows.Forms.TextBox
+    Friend WithEvents Label326 As System.Windows.Forms.Label
+    Friend WithEvents Label327 As System.Windows.Forms.Label
+
+End Class

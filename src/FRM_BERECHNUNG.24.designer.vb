@@ -1,0 +1,63 @@
+Partial Class FRM_BERECHNUNG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DG_R7_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents DG_R6_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents DG_R5_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents DG_R4_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents DG_R3_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents DG_R2_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label369 As System.Windows.Forms.Label
+    Friend WithEvents DG_R1_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label370 As System.Windows.Forms.Label
+    Friend WithEvents DG_12er As System.Windows.Forms.TextBox
+    Friend WithEvents Label371 As System.Windows.Forms.Label
+    Friend WithEvents DG_11er As System.Windows.Forms.TextBox
+    Friend WithEvents Label372 As System.Windows.Forms.Label
+    Friend WithEvents DG_10er As System.Windows.Forms.TextBox
+    Friend WithEvents Label373 As System.Windows.Forms.Label
+    Friend WithEvents DG_9er As System.Windows.Forms.TextBox
+    Friend WithEvents Label374 As System.Windows.Forms.Label
+    Friend WithEvents DG_8er As System.Windows.Forms.TextBox
+    Friend WithEvents Label375 As System.Windows.Forms.Label
+    Friend WithEvents DG_7er As System.Windows.Forms.TextBox
+    Friend WithEvents Label376 As System.Windows.Forms.Label
+    Friend WithEvents DG_6er As System.Windows.Forms.TextBox
+    Friend WithEvents Label377 As System.Windows.Forms.Label
+    Friend WithEvents DG_5er As System.Windows.Forms.TextBox
+    Friend WithEvents Label378 As System.Windows.Forms.Label
+    Friend WithEvents DG_4er As System.Windows.Forms.TextBox
+    Friend WithEvents Label379 As System.Windows.Forms.Label
+    Friend WithEvents DG_3er As System.Windows.Forms.TextBox
+    Friend WithEvents Label380 As System.Windows.Forms.Label
+    Friend WithEvents DG_2er As System.Windows.Forms.TextBox
+    Friend WithEvents Label381 As System.Windows.Forms.Label
+    Friend WithEvents Label382 As System.Windows.Forms.Label
+    Friend WithEvents DG_RANDDÄMMSTREIFEN As System.Windows.Forms.TextBox
+    Friend WithEvents Label383 As System.Windows.Forms.Label
+    Friend WithEvents DG_FÜHRUNGSBÖGEN As System.Windows.Forms.TextBox
+    Friend WithEvents Label384 As System.Windows.Forms.Label
+    Friend WithEvents DG_SCHUTZROHR As System.Windows.Forms.TextBox
+    Friend WithEvents Label385 As System.Windows.Forms.Label
+    Friend WithEvents DG_FUGENSCHUTZPROFIL As System.Windows.Forms.TextBox
+    Friend WithEvents Label386 As System.Windows.Forms.Label
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+    Friend WithEvents Label388 As System.Windows.Forms.Label
+    Friend WithEvents DG_DÄMMUNG As System.Windows.Forms.TextBox
+    Friend WithEvents Label389 As System.Windows.Forms.Label
+    Friend WithEvents Label390 As System.Windows.Forms.Label
+    Friend WithEvents Label391 As System.Windows.Forms.Label
+    Friend WithEvents Label392 As System.Windows.Forms.Label
+    Friend WithEvents Label393 As System.Windows.Forms.Label
+    Friend WithEvents Label394 As System.Windows.Forms.Label
+    Friend WithEvents Label395 As System.Windows.Forms.Label
+    Friend WithEvents DG_HR As System.Windows.Forms.TextBox
+    Friend WithEvents DG_HK As System.Windows.Forms.TextBox
+    Friend WithEvents DG_QM As System.Windows.Forms.TextBox
+    Friend WithEvents DG_R7_HK As System.Windows.Forms.TextBox
+    Friend WithEvents DG_R8_HK As System.Windows.Forms.TextBox
+    Friend WithEvents DG_R6_HK As System.Windows.Forms.TextBox
+    Friend WithEvents DG_R5_HK As System.Windows.Forms.TextBox
+    Friend WithEvents DG_R7_QM As System.Windows.Forms.TextBox
+
+End Class

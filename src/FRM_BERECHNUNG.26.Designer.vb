@@ -1,0 +1,54 @@
+Partial Class FRM_BERECHNUNG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OG2_NAME As TextBox
+    Friend WithEvents L_DG_NAME As Label
+    Friend WithEvents DG_NAME As TextBox
+    Friend WithEvents KG_R9 As TextBox
+    Friend WithEvents KG_R11_HKL As TextBox
+    Friend WithEvents KG_R11_HR As TextBox
+    Friend WithEvents KG_R11_VA As ComboBox
+    Friend WithEvents KG_R11_HK As TextBox
+    Friend WithEvents KG_R11_QM As TextBox
+    Friend WithEvents KG_R11_B As TextBox
+    Friend WithEvents KG_R11_L As TextBox
+    Friend WithEvents KG_R11 As TextBox
+    Friend WithEvents KG_R10_HKL As TextBox
+    Friend WithEvents KG_R10_HR As TextBox
+    Friend WithEvents KG_R10_VA As ComboBox
+    Friend WithEvents KG_R10_HK As TextBox
+    Friend WithEvents KG_R10_QM As TextBox
+    Friend WithEvents KG_R10_B As TextBox
+    Friend WithEvents KG_R10_L As TextBox
+    Friend WithEvents KG_R10 As TextBox
+    Friend WithEvents KG_R9_HKL As TextBox
+    Friend WithEvents KG_R9_HR As TextBox
+    Friend WithEvents KG_R9_VA As ComboBox
+    Friend WithEvents KG_R9_HK As TextBox
+    Friend WithEvents KG_R9_QM As TextBox
+    Friend WithEvents KG_R9_B As TextBox
+    Friend WithEvents KG_R9_L As TextBox
+    Friend WithEvents KG_R12_HKL As TextBox
+    Friend WithEvents KG_R12_HR As TextBox
+    Friend WithEvents KG_R12_VA As ComboBox
+    Friend WithEvents KG_R12_HK As TextBox
+    Friend WithEvents KG_R12_QM As TextBox
+    Friend WithEvents KG_R12_B As TextBox
+    Friend WithEvents KG_R12_L As TextBox
+    Friend WithEvents KG_R12 As TextBox
+    Friend WithEvents EG_R11_HKL As TextBox
+    Friend WithEvents EG_R12_HKL As TextBox
+    Friend WithEvents EG_R10_HKL As TextBox
+    Friend WithEvents EG_R9_HKL As TextBox
+    Friend WithEvents EG_R11_HR As TextBox
+    Friend WithEvents EG_R12_HR As TextBox
+    Friend WithEvents EG_R10_HR As TextBox
+    Friend WithEvents EG_R9_HR As TextBox
+    Friend WithEvents EG_R12_VA As ComboBox
+    Friend WithEvents EG_R11_VA As ComboBox
+    Friend WithEvents EG_R10_VA As ComboBox
+    Friend WithEvents EG_R9_VA As ComboBox
+    Friend WithEvents EG_R11_HK As TextBox
+    Friend WithEvents EG_R12_HK As TextBox
+    Friend WithEvents EG_R10_HK As TextBox
+End Class

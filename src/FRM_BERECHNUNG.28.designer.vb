@@ -1,0 +1,52 @@
+Partial Class FRM_BERECHNUNG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OG1_R5_HKL As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R7_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG1_R7_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG1_R6_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG1_R5_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG1_R4_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG1_R7_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R7_QM As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_QM As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6_QM As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5_QM As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R7_B As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_B As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6_B As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5_B As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R7_L As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8_L As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6_L As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5_L As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R7 As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R8 As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R6 As System.Windows.Forms.TextBox
+    Friend WithEvents OG1_R5 As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R11_HKL As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R12_HKL As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R10_HKL As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R9_HKL As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R11_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R12_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R10_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R9_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R12_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R11_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R10_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R9_VA As System.Windows.Forms.ComboBox
+    Friend WithEvents OG2_R11_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R12_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R10_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R9_HK As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R11_QM As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_R12_QM As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,246 @@
+Imports System.Xml
+Imports System.Xml.XPath
+Imports System.IO
+Imports System.Math
+Imports System.Drawing.Printing
+
+
+Partial Public Class FRM_Materialaufstellung
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Reset so the next preview or print run starts counting from page 1.
+    ''' </summary>
+    Private Sub PrintDocument1_EndPrint(sender As Object, e As PrintEventArgs) Handles PrintDocument1.EndPrint
+        pageNr = 1
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BTN_SEITENANSICHT.Click
+        createprintpage()
+        PrintDialog1.AllowSomePages = True
+        PrintDialog1.AllowSelection = True
+
+        If PrintDialog1.ShowDialog = DialogResult.OK Then
+            If PrintPreviewDialog1.ShowDialog() = DialogResult.OK Then
+                PrintPreviewDialog1.BringToFront()
+                PrintPreviewDialog1.Focus()
+            End If
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs)
+        PrintDialog1.AllowSomePages = True
+        PrintDialog1.AllowSelection = False
+
+        If PrintDialog1.ShowDialog = DialogResult.OK Then PrintDocument1.Print()
+
+    End Sub
+
+    Private Sub TRANSLATE_FORM(ByVal ctrls As Control.ControlCollection, ByVal language As String)
+        Dim newtext As Object
+
+        Dim myXpathDoc As IXPathNavigable = New XPathDocument(Translationfile)
+
+        FRM_LADEBALKEN.ProgressBar1.Value = 20
+
+        Dim doc As XPathDocument = New XPathDocument(Translationfile)
+
+        Dim node As XPathNavigator
+        Dim nav2 As XPathNavigator
+        nav2 = doc.CreateNavigator()
+
+        Dim ctrl As Control
+        Dim iter As XPathNodeIterator
+
+        For Each ctrl In ctrls
+
+            If (TypeOf (ctrl) Is System.Windows.Forms.Label) Then
+                ' The control name goes inside a single-quoted XPath literal, so a name containing
+                ' an apostrophe would break the query.
+                iter = nav2.Select("/TRANSLATION/MATERIALAUFSTELLUNG/LABEL[NAME='" + ctrl.Name + "']")
+                FRM_LADEBALKEN.ProgressBar1.Value = 50
+
+            ElseIf (TypeOf (ctrl) Is System.Windows.Forms.TabPage) Then
+                iter = nav2.Select("/TRANSLATION/MATERIALAUFSTELLUNG/TAB[NAME='" + ctrl.Name + "']")
+                FRM_LADEBALKEN.ProgressBar1.Value = 50
+
+            ElseIf (TypeOf (ctrl) Is System.Windows.Forms.Button) Then
+
+                iter = nav2.Select("/TRANSLATION/MATERIALAUFSTELLUNG/BTN[NAME='" + ctrl.Name + "']")
+                FRM_LADEBALKEN.ProgressBar1.Value = 50
+
+            ElseIf (TypeOf (ctrl) Is System.Windows.Forms.TextBox) AndAlso ((Mid(ctrl.Name, ctrl.Name.Length - 2, 3)) = "VPE") Then
+
+                iter = nav2.Select("/TRANSLATION/MATERIALAUFSTELLUNG/TEXTBOX[NAME='" + ctrl.Name + "']")
+                FRM_LADEBALKEN.ProgressBar1.Value = 50
+
+            Else
+                GoTo next_control
+            End If
+
+            ' If several entries share the same NAME, the last match wins because each pass
+            ' overwrites newtext.
+            While iter.MoveNext()
+                node = iter.Current
+                newtext = node.SelectSingleNode(If(language, "")).Value
+            End While
+            FRM_LADEBALKEN.ProgressBar1.Value = 80
+            ctrl.Text = newtext
+
+next_control:
+            FRM_LADEBALKEN.ProgressBar1.Value = 100
+            ' This recursion runs for every control, including skipped ones, so labels and buttons
+            ' nested in panels or tab pages are translated too.
+            TRANSLATE_FORM(ctrl.Controls, language)  'recursive
+
+
+        Next ctrl
+
+        ' Header entries are named COL0 to COL8, which map to the grid's first nine columns, so
+        ' the grid needs at least nine columns.
+        For a As Object = 0 To 8
+
+            iter = nav2.Select("/TRANSLATION/MATERIALAUFSTELLUNG/DGV[NAME='COL" & a & "']")
+            While iter.MoveNext()
+
+                DataGridView1.Columns.Item(a).HeaderText = iter.Current.SelectSingleNode(If(language, "")).Value.ToString
+
+            End While
+
+        Next
+
+        Me.Text = CStr(read_xml("/TRANSLATION/MATERIALAUFSTELLUNG/TITLE", Translationfile, My.Settings.LANGUAGE))
+
+    End Sub
+
+    Private Sub ProcessControls()
+        Dim sfd As New SaveFileDialog
+
+        sfd.Filter = file_filter
+        If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim xmlfilepath As String = sfd.FileName
+            Dim xmlw As XmlWriter
+
+            Dim xws As New XmlWriterSettings
+            xws.Indent = True
+            xmlw = XmlWriter.Create(xmlfilepath, xws)
+            xmlw.WriteStartDocument()
+            xmlw.WriteStartElement("TRANSLATIONFILE")
+
+            For Each ctrl As Control In Me.Controls
+
+
+                ' Only the form's direct children are scanned, unlike the recursive translation. A
+                ' VPE text box inside a container is not exported.
+                If (TypeOf (ctrl) Is System.Windows.Forms.TextBox) And ((Mid(ctrl.Name, ctrl.Name.Length - 2, 3)) = "VPE") Then
+
+                    xmlw.WriteStartElement("TEXTBOX")
+                    xmlw.WriteElementString("NAME", ctrl.Name)
+                    ' All three language entries are seeded with the current text, to be
+                    ' overwritten by the translator.
+                    xmlw.WriteElementString("DE", ctrl.Text)
+                    xmlw.WriteElementString("EN", ctrl.Text)
+                    xmlw.WriteElementString("FR", ctrl.Text)
+                    ' The colour marks which text boxes went into the template.
+                    ctrl.BackColor = Color.Brown
+                    xmlw.WriteEndElement()
+                End If
+            Next
+            xmlw.WriteEndElement()
+            ' Closing writes out the buffered XML. Without it the file can be left incomplete.
+            xmlw.Close()
+            MsgBox("fertig")
+
+        End If
+
+    End Sub
+
+    Private Sub Button1_Click_2(sender As Object, e As EventArgs)
+        ProcessControls()
+    End Sub
+
+    Private Function get_article()
+        Dim projekt, bae, file, system_material As Object
+
+        projekt = My.Settings.KUNDE
+        file = FRM_BERECHNUNG.INPUT_FILENAME.Text
+        system_material = read_xml("/GALRAFEN-BERECHNUNG", file, "SYSTEM")
+        ' The order of these calls is the order in which items are transferred. The last argument
+        ' is the item's position code in the list.
+        Transfer_MAT(file, "HR", "HR", projekt, "A.01")
+        Transfer_MAT(file, "TACKERNADELN", "TACKERNADELN", projekt, "A.02")
+        Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG", projekt, "A.05.1")
+        Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG2", projekt, "A.05.2")
+        Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG3", projekt, "A.05.3")
+        Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG4", projekt, "A.05.4")
+        Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG5", projekt, "A.05.5")
+
+        ' The extra insulation items are taken only when the calculation has a positive area for
+        ' this type.
+        If FRM_BERECHNUNG.QM_VA125 > 0 Then
+
+            Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG6", projekt, "A.05.6")
+            Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG7", projekt, "A.05.7")
+
+        End If
+
+        If FRM_BERECHNUNG.QM_VA250 > 0 Then
+
+            Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG8", projekt, "A.05.8")
+            Transfer_MAT(file, "DÄMMUNG", "DAEMMUNG9", projekt, "A.05.9")
+
+        End If
+
+
+        ' The Öko bend and feed-line items apply only to this system combined with this project
+        ' setting.
+        If system_material = "Trocken_ÖKO" And projekt = "DE_GC" Then
+            Transfer_MAT(file, "DÄMMUNG", "OEKOBOGEN", projekt, "A.05.10")
+            Transfer_MAT(file, "DÄMMUNG", "OEKOZULEITUNG", projekt, "A.05.11")
+        End If
+
+        Transfer_MAT(file, "KLEBEBAND", "KLEBEBAND", projekt, "A.04")
+        Transfer_MAT(file, "RUNDPROFIL", "RUNDPROFIL", projekt, "A.05")
+        Transfer_MAT(file, "MULTISET", "MULTISET", projekt, "A.06")
+        Transfer_MAT(file, "RANDDÄMMSTREIFEN", "RANDDAEMM", projekt, "A.07")
+        Transfer_MAT(file, "ESTRICHEMULSION", "ESTRICHEMULSION", projekt, "A.08")
+        Transfer_MAT(file, "PESTREIFEN", "FUGENSCHUTZ", projekt, "A.09")
+        Transfer_MAT(file, "SCHUTZROHR", "SCHUTZROHR", projekt, "A.10")
+        Transfer_MAT(file, "FÜHRUNGSBÖGEN", "BOEGEN", projekt, "A.11")
+        Transfer_MAT(file, "VERTEILER/IIer", "VERT_2", projekt, "A.12")
+        Transfer_MAT(file, "VERTEILER/IIIer", "VERT_3", projekt, "A.13")
+        Transfer_MAT(file, "VERTEILER/IVer", "VERT_4", projekt, "A.14")
+        Transfer_MAT(file, "VERTEILER/Ver", "VERT_5", projekt, "A.15")
+        Transfer_MAT(file, "VERTEILER/VIer", "VERT_6", projekt, "A.16")
+        Transfer_MAT(file, "VERTEILER/VIIer", "VERT_7", projekt, "A.17")
+        Transfer_MAT(file, "VERTEILER/VIIIer", "VERT_8", projekt, "A.18")
+        Transfer_MAT(file, "VERTEILER/IXer", "VERT_9", projekt, "A.19")
+        Transfer_MAT(file, "VERTEILER/Xer", "VERT_10", projekt, "A.20")
+        Transfer_MAT(file, "VERTEILER/XIer", "VERT_11", projekt, "A.21")
+        Transfer_MAT(file, "VERTEILER/XIIer", "VERT_12", projekt, "A.22")
+        Transfer_MAT(file, "VERTEILER/SUM", "KUGELHAHN", projekt, "A.22")
+        Transfer_MAT(file, "VERTEILER/SUM", "HIRSCHGEWEIH", projekt, "A.22.1")
+        ' This runs between the distributor accessories and the actuators, which keeps its items
+        ' at that point in the sequence.
+        Transfer_FIX(file)
+        Transfer_MAT(file, "STELLANTRIEBE", "STELLANTRIEB", projekt, "A.23")
+        Transfer_MAT(file, "KLEMMVERSCHRAUBUNGEN", "KLEMMVERSCHRAUBUNGEN", projekt, "A.24")
+        Transfer_MAT(file, "KLEMMLEISTE", "KLEMMLEISTE", projekt, "A.25")
+        Transfer_MAT(file, "THERMOSTAT", "THERMOSTAT", projekt, "A.26")
+        Transfer_MAT(file, "VERTEILER/SCHRANK3er", "SCHRANK_3", projekt, "A.27")
+        Transfer_MAT(file, "VERTEILER/SCHRANK6er", "SCHRANK_6", projekt, "A.28")
+        Transfer_MAT(file, "VERTEILER/SCHRANK9er", "SCHRANK_9", projekt, "A.29")
+        Transfer_MAT(file, "VERTEILER/SCHRANK11er", "SCHRANK_11", projekt, "A.30")
+        Transfer_MAT(file, "VERTEILER/SCHRANK16er", "SCHRANK_16", projekt, "A.31")
+
+        If FRM_BERECHNUNG.SYSTEM_MESSAGE = "FLOORTEC Gittermatte" Then
+
+            ' Only the 100x100 mm grid variant is transferred, so any other grid has to be changed
+            ' by hand.
+            MessageBox.Show("ACHTUNG: Es wird nur die FLOORTEC Gittermatte - Raster 100x100 mm angezogen. Änderungen bitte manuell")
+
+        End If
+
+    End Function
+
+End Class

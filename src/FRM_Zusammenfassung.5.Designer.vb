@@ -1,0 +1,54 @@
+Partial Class FRM_Zusammenfassung
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DG_FUGENSCHUTZPROFIL As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents DG_DÄMMUNG As System.Windows.Forms.TextBox
+    Friend WithEvents DG_HR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_Klemmverschraubungen As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_KLEMMLEISTE As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_THERMOSTAT As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_STELLANTRIEBE As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_Multiset As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_KLEBEBAND As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_Rundprofil As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_TACKERNADELN As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_ESTRICHEMULSION As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_12er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_11er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_10er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_9er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_8er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_7er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_6er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_5er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_4er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_3er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_2er As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_Randdämmstreifen As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_FÜHRUNGSBÖGEN As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_SCHUTZROHR As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_FUGENSCHUTZPROFIL As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents OG2_DÄMMUNG As System.Windows.Forms.TextBox
+    Friend WithEvents OG2_HR As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_Klemmverschraubungen As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_KLEMMLEISTE As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_THERMOSTAT As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_STELLANTRIEBE As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_Multiset As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_KLEBEBAND As System.Windows.Forms.TextBox
+    Friend WithEvents SUMME_Rundprofil As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_TACKERNADELN As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_ESTRICHEMULSION As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_12er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_11er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_10er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_9er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_8er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_7er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_6er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_5er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_4er As System.Windows.Forms.TextBox
+    Friend WithEvents SUM_3er As System.Windows.Forms.TextBox
+End Class
