@@ -257,5 +257,26 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        Public ReadOnly Property cosmo() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("cosmo", resourceCulture)
+                Return CType(obj,System.Drawing.Icon)
+            End Get
+        End Property
+        
+        Public ReadOnly Property cosmo_logo_hoch() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("cosmo_logo_hoch", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Public ReadOnly Property RALDATEC() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("RALDATEC", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
