@@ -4,15 +4,26 @@ Public Class StartTests
     <Fact>
     Public Sub StartWithoutConfirmedSerialShowsOnlyTheChooser()
         UiThread.Run(Sub()
-                         UiThread.CloseAll()
-                         App.Settings.SERIALOK = "FALSE"
-                         Dim main = App.Forms.FRM_BERECHNUNG
-                         main.Show()
-                         UiThread.Pump()
+                         Dim main = UiThread.StartMain("FALSE")
                          Assert.True(App.Forms.FRM_LANG_CHOOSER.Visible)
                          Assert.False(main.BTN_ANGEBOT.Enabled)
                          Assert.Equal(0, main.INPUT_SYSTEM.Items.Count)
                          Assert.Contains("~~ missing Serial ~~ xcopyinstall - Assembly" & App.Application.Info.Version.ToString, App.Forms.FRM_LANG_CHOOSER.Text)
+                         UiThread.CloseAll()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithConfirmedSerialListsTheSystemsOfThePriceList()
+        UiThread.Run(Sub()
+                         Dim main = UiThread.StartMain("TRUE", "AT_AT")
+                         Assert.False(App.Forms.FRM_LANG_CHOOSER.Visible)
+                         Assert.True(main.BTN_ANGEBOT.Enabled)
+                         Assert.Equal(10, main.INPUT_SYSTEM.Items.Count)
+                         Assert.Contains("FLOORTEC Gittermatte", main.INPUT_SYSTEM.Items.Cast(Of String))
+                         Assert.Equal("Kellergeschoss", main.KG_NAME.Text)
+                         ' The AT price list keeps its fixed cabinet texts after translation.
+                         Assert.Equal("bis 3", main.Label154.Text)
                          UiThread.CloseAll()
                      End Sub)
     End Sub

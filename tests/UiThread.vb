@@ -44,6 +44,22 @@ Public Module UiThread
         Next
     End Sub
 
+    ''' <summary>
+    ''' Starts the main form as the program does, on a copy whose licence settings this test
+    ''' process sets itself.
+    ''' </summary>
+    Public Function StartMain(serialOk As String, Optional kunde As String = "DE_GC", Optional language As String = "DE") As MiveLix.FRM_BERECHNUNG
+        CloseAll()
+        App.Settings.SERIALOK = serialOk
+        App.Settings.FIRSTSTART = "FALSE"
+        App.Settings.KUNDE = kunde
+        App.Settings.LANGUAGE = language
+        Dim main = App.Forms.FRM_BERECHNUNG
+        main.Show()
+        Pump()
+        Return main
+    End Function
+
     ''' <summary>Closes every open form, so that the next test gets new default instances.</summary>
     Public Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()

@@ -1,0 +1,48 @@
+Public Class TranslationTests
+    <Fact>
+    Public Sub EnglishTranslatesLabelsTabsButtonsAndTitle()
+        UiThread.Run(Sub()
+                         Dim main = UiThread.StartMain("TRUE", "DE_GC", "EN")
+                         Assert.Equal("System", main.L_INPUT_SYSTEM.Text)
+                         Assert.Equal("Basement", main.TAB_KG.Text)
+                         Assert.Equal("Load", main.BTN_LADEN.Text)
+                         Assert.StartsWith("Underfloor heating quick calculation xcopyinstall", main.Text)
+                         ' Floor names are taken from the translated tab captions.
+                         Assert.Equal("Ground floor", main.EG_NAME.Text)
+                         UiThread.CloseAll()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ControlWithoutEntryTakesThePreviousTranslation()
+        UiThread.Run(Sub()
+                         UiThread.CloseAll()
+                         App.Settings.SERIALOK = "TRUE"
+                         App.Settings.FIRSTSTART = "FALSE"
+                         App.Settings.KUNDE = "DE_GC"
+                         App.Settings.LANGUAGE = "EN"
+                         Dim main = App.Forms.FRM_BERECHNUNG
+                         Dim unknown As New Label With {.Name = "L_NOT_IN_FILE", .Text = "unchanged"}
+                         main.TAB_INFO.Controls.Add(unknown)
+                         main.Show()
+                         UiThread.Pump()
+                         Dim before = main.TAB_INFO.Controls.Cast(Of Control).TakeWhile(Function(c) c IsNot unknown).Last(Function(c) TypeOf c Is Label)
+                         Assert.Equal(before.Text, unknown.Text)
+                         UiThread.CloseAll()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageWithoutEntryStopsTheLoadBeforeTheSystemList()
+        UiThread.Run(Sub()
+                         Dim main As MiveLix.FRM_BERECHNUNG = Nothing
+                         Try
+                             main = UiThread.StartMain("TRUE", "DE_GC", "FR")
+                         Catch ex As NullReferenceException
+                             main = App.Forms.FRM_BERECHNUNG
+                         End Try
+                         Assert.Equal(0, main.INPUT_SYSTEM.Items.Count)
+                         UiThread.CloseAll()
+                     End Sub)
+    End Sub
+End Class
