@@ -147,10 +147,10 @@ Partial Public Class FRM_BERECHNUNG
                         Return Aufrunden(wert * 6)
 
                     ElseIf Verlegeabstand = "200 mm" Then
-                        Return Aufrunden(wert * 4)
+                        Return Aufrunden(wert * 5)
 
                     ElseIf Verlegeabstand = "250 mm" Then
-                        Return Aufrunden(wert * 5)
+                        Return Aufrunden(wert * 4)
 
                     ElseIf Verlegeabstand = "300 mm" Then
                         Return Aufrunden(wert * 3)

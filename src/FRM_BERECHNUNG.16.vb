@@ -6,13 +6,13 @@ Partial Public Class FRM_BERECHNUNG
 #Region "KG R1"
 
     Private Sub KG_R1_HK_TextChanged(sender As Object, e As EventArgs) Handles KG_R1_HK.TextChanged
-        ' With no VA entry the row keeps no values: HK and HR are blanked and the storey total is
+        ' With no VA entry the row keeps no values: HK, HR and HKL are blanked and the storey total is
         ' rebuilt without them. Blanking HK raises this handler once more, but the text is then
         ' already empty, so no further event follows.
         If KG_R1_VA.Text = "" Then
             KG_R1_HK.Text = ""
             KG_R1_HR.Text = ""
-            KG_R1_HR.Text = ""
+            KG_R1_HKL.Text = ""
             ' The total always sums all twelve rows of the storey, not just the changed one, so
             ' values in other rows are picked up as well.
             KG_HK.Text = Aufrunden(CDbl(is_leer(KG_R1_HK.Text)) + CDbl(is_leer(KG_R2_HK.Text)) + CDbl(is_leer(KG_R3_HK.Text)) + CDbl(is_leer(KG_R4_HK.Text)) + CDbl(is_leer(KG_R5_HK.Text)) + CDbl(is_leer(KG_R6_HK.Text)) + CDbl(is_leer(KG_R7_HK.Text)) + CDbl(is_leer(KG_R8_HK.Text)) + CDbl(is_leer(KG_R9_HK.Text)) + CDbl(is_leer(KG_R10_HK.Text)) + CDbl(is_leer(KG_R11_HK.Text)) + is_leer(KG_R12_HK.Text))
@@ -42,7 +42,7 @@ Partial Public Class FRM_BERECHNUNG
         If EG_R1_VA.Text = "" Then
             EG_R1_HK.Text = ""
             EG_R1_HR.Text = ""
-            EG_R1_HR.Text = ""
+            EG_R1_HKL.Text = ""
             EG_HK.Text = Aufrunden(CDbl(is_leer(EG_R1_HK.Text)) + CDbl(is_leer(EG_R2_HK.Text)) + CDbl(is_leer(EG_R3_HK.Text)) + CDbl(is_leer(EG_R4_HK.Text)) + CDbl(is_leer(EG_R5_HK.Text)) + CDbl(is_leer(EG_R6_HK.Text)) + CDbl(is_leer(EG_R7_HK.Text)) + CDbl(is_leer(EG_R8_HK.Text)) + CDbl(is_leer(EG_R9_HK.Text)) + CDbl(is_leer(EG_R10_HK.Text)) + CDbl(is_leer(EG_R11_HK.Text)) + CDbl(is_leer(EG_R12_HK.Text)))
         Else
             If IsNumeric(EG_R1_HK.Text) Then
@@ -283,7 +283,7 @@ Partial Public Class FRM_BERECHNUNG
         If OG1_R1_VA.Text = "" Then
             OG1_R1_HK.Text = ""
             OG1_R1_HR.Text = ""
-            OG1_R1_HR.Text = ""
+            OG1_R1_HKL.Text = ""
             ' Assigning OG1_HK raises OG1_HK_TextChanged above. Clearing this row therefore also
             ' redistributes manifolds, actuators, fittings and guide bends for the storey.
             OG1_HK.Text = Aufrunden(CDbl(is_leer(OG1_R1_HK.Text)) + CDbl(is_leer(OG1_R2_HK.Text)) + CDbl(is_leer(OG1_R3_HK.Text)) + CDbl(is_leer(OG1_R4_HK.Text)) + CDbl(is_leer(OG1_R5_HK.Text)) + CDbl(is_leer(OG1_R6_HK.Text)) + CDbl(is_leer(OG1_R7_HK.Text)) + CDbl(is_leer(OG1_R8_HK.Text)) + CDbl(is_leer(OG1_R9_HK.Text)) + CDbl(is_leer(OG1_R10_HK.Text)) + CDbl(is_leer(OG1_R11_HK.Text)) + CDbl(is_leer(OG1_R12_HK.Text)))
@@ -420,7 +420,7 @@ Partial Public Class FRM_BERECHNUNG
         If OG2_R1_VA.Text = "" Then
             OG2_R1_HK.Text = ""
             OG2_R1_HR.Text = ""
-            OG2_R1_HR.Text = ""
+            OG2_R1_HKL.Text = ""
             ' Assigning OG2_HK raises OG2_HK_TextChanged, which redistributes all derived OG2
             ' quantities.
             OG2_HK.Text = Aufrunden(CDbl(is_leer(OG2_R1_HK.Text)) + CDbl(is_leer(OG2_R2_HK.Text)) + CDbl(is_leer(OG2_R3_HK.Text)) + CDbl(is_leer(OG2_R4_HK.Text)) + CDbl(is_leer(OG2_R5_HK.Text)) + CDbl(is_leer(OG2_R6_HK.Text)) + CDbl(is_leer(OG2_R7_HK.Text)) + CDbl(is_leer(OG2_R8_HK.Text)) + CDbl(is_leer(OG2_R9_HK.Text)) + CDbl(is_leer(OG2_R10_HK.Text)) + CDbl(is_leer(OG2_R11_HK.Text)) + CDbl(is_leer(OG2_R12_HK.Text)))

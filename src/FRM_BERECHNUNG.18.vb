@@ -287,7 +287,7 @@ Partial Public Class FRM_BERECHNUNG
             'Erdgeschoss
 
             Try
-                If read_xml("/GALRAFEN-BERECHNUNG/EG/NAME", FILENAME, "XYZ") = "Kellergeschoss" Then
+                If read_xml("/GALRAFEN-BERECHNUNG/EG/NAME", FILENAME, "XYZ") = "Erdgeschoss" Then
                     EG_NAME.Text = TAB_EG.Text
                 Else
                     ' Any other stored ground-floor name is taken as is. The node is read a second
@@ -459,7 +459,7 @@ Partial Public Class FRM_BERECHNUNG
             'Obergeschoss 1
 
             Try
-                If read_xml("/GALRAFEN-BERECHNUNG/OG1/NAME", FILENAME, "XYZ") = "Kellergeschoss" Then
+                If read_xml("/GALRAFEN-BERECHNUNG/OG1/NAME", FILENAME, "XYZ") = "1. OG" Then
                     OG1_NAME.Text = TAB_OG1.Text
                 Else
                     ' Any other stored name for the first upper floor is taken as is, from a
@@ -637,7 +637,7 @@ Partial Public Class FRM_BERECHNUNG
             'Obergeschoss 2
 
             Try
-                If read_xml("/GALRAFEN-BERECHNUNG/OG2/NAME", FILENAME, "XYZ") = "Kellergeschoss" Then
+                If read_xml("/GALRAFEN-BERECHNUNG/OG2/NAME", FILENAME, "XYZ") = "2. OG" Then
                     OG2_NAME.Text = TAB_OG2.Text
                 Else
                     ' Any other stored name for the second upper floor is taken as is, from a
@@ -811,7 +811,7 @@ Partial Public Class FRM_BERECHNUNG
             'Dachgeschoss
 
             Try
-                If read_xml("/GALRAFEN-BERECHNUNG/DG/NAME", FILENAME, "XYZ") = "Kellergeschoss" Then
+                If read_xml("/GALRAFEN-BERECHNUNG/DG/NAME", FILENAME, "XYZ") = "DG" Then
                     DG_NAME.Text = TAB_DG.Text
                 Else
                     ' Any other stored attic name is taken as is, from a second read of the node.

@@ -55,7 +55,7 @@ Partial Public Class FRM_BERECHNUNG
             KG_TACKERNADELN.Text = Aufrunden((CDbl(KG_QM.Text) * 3))
             KG_Multiset.Text = 0
             KG_FUGENSCHUTZPROFIL.Text = Aufrunden(CDbl(CDbl(KG_QM.Text) * 0.1))
-            KG_SCHUTZROHR.Text = Aufrunden(CDbl(KG_QM.Text))
+            KG_SCHUTZROHR.Text = Aufrunden(CDbl(CDbl(KG_QM.Text) * 0.2))
             KG_FÜHRUNGSBÖGEN.Text = CDbl(KG_HK.Text) * 2
             KG_ESTRICHEMULSION.Text = CDbl(KG_DÄMMUNG.Text) * 0.2
         End If
@@ -66,7 +66,7 @@ Partial Public Class FRM_BERECHNUNG
             KG_TACKERNADELN.Text = Aufrunden((CDbl(KG_QM.Text) * 15))
             KG_Multiset.Text = 0
             KG_FUGENSCHUTZPROFIL.Text = Aufrunden(CDbl(CDbl(KG_QM.Text) * 0.1))
-            KG_SCHUTZROHR.Text = Aufrunden(CDbl(KG_QM.Text))
+            KG_SCHUTZROHR.Text = Aufrunden(CDbl(CDbl(KG_QM.Text) * 0.2))
             KG_FÜHRUNGSBÖGEN.Text = CDbl(KG_HK.Text) * 2
             KG_ESTRICHEMULSION.Text = CDbl(KG_DÄMMUNG.Text) * 0.2
         End If
