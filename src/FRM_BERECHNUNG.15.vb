@@ -237,10 +237,11 @@ Partial Public Class FRM_BERECHNUNG
             save_calc("0")
             Exit Sub
         Else
-            ' The calculation is saved before the loading bar and material list forms are shown.
+            ' The calculation is saved before the loading bar and the summary are shown; the
+            ' summary opens the material list as its Load ends.
             save_calc(INPUT_FILENAME.Text)
             FRM_LADEBALKEN.Show()
-            FRM_Materialaufstellung.Show()
+            FRM_Zusammenfassung.Show()
         End If
 
     End Sub

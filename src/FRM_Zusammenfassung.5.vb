@@ -6,7 +6,7 @@ Partial Public Class FRM_Zusammenfassung
     ''' same name here. Values are copied as text without parsing, so an empty source field stays
     ''' empty. A non-numeric value reaches the calc routines unchanged.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         '' laden der Werte aus KG in KG Spalte
