@@ -15,16 +15,166 @@ Partial Public Class FRM_Materialaufstellung
         pageNr = 1
     End Sub
 
+    ''' <summary>
+    ''' Draws one page per call: page 1 holds the project, then one page per floor with an area above
+    ''' 0, then the material pages that WriteXML_new wrote, 20 rows each, by their SEITE. With
+    ''' chB_preis checked every row gets its price from PRICE.xml, and the last page the totals.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim schrift As New Font("Arial", 9)
+        Dim titel As New Font("Arial", 14, FontStyle.Bold)
+        Dim x As Single = e.MarginBounds.Left
+        Dim y As Single = e.MarginBounds.Top
+        Dim zeile As Single = schrift.GetHeight(e.Graphics) + 4
+        Dim B = FRM_BERECHNUNG
+        ' Mono's printer graphics count units in points (1/72 inch), where .NET and the preview
+        ' count 1/100 inch, and keep the transform from page to page.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            e.Graphics.ResetTransform()
+            e.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
+
+        If pageNr = 1 Then
+            GeSum = 0
+            waehrung = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "WAEHRUNG")
+            mw_name = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST_NAME")
+            Prozent = Val(read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST"))
+        End If
+
+        ' The floors with an area, in the order createprintpage counts them.
+        Dim etagen As New List(Of String)
+        For Each etage In New String() {"KG", "EG", "OG1", "OG2", "DG"}
+            If Val(B.getTextboxByString(etage & "_QM").Text) > 0 Then etagen.Add(etage)
+        Next
+
+        If pageNr = 1 Then
+            'Projektseite: Beschriftung und Inhalt aus dem Projektblatt
+            e.Graphics.DrawString(B.Text, titel, Brushes.Black, x, y)
+            y += 3 * zeile
+            For Each feld In New Control()() {
+                    New Control() {B.L_ALL_BAUHERR, Nothing},
+                    New Control() {B.L_ALL_NAME, B.ALL_BH_Text}, New Control() {B.L_ALL_BH_STRASSE, B.ALL_BH_STRASSE},
+                    New Control() {B.L_ALL_BH_ORT, B.ALL_BH_ORT}, New Control() {B.L_ALL_BH_TEL, B.ALL_BH_TEL},
+                    New Control() {B.L_ALL_BH_FAX, B.ALL_BH_FAX}, New Control() {B.L_ALL_BH_MAIL, B.ALL_BH_MAIL},
+                    New Control() {B.L_ALL_PROJEKTNUMMER, B.ALL_Projektnummer}, New Control() {B.L_ALL_PROJEKTNAME, B.ALL_PROJEKTNAME},
+                    New Control() {B.L_ALL_DATUM, B.ALL_DATUM}, New Control() {B.L_ALL_GROSSHANDEL, B.ALL_Großhandel},
+                    New Control() {B.L_ALL_BEARBEITER, B.ALL_BEARBEITER}, New Control() {B.L_INPUT_SYSTEM, B.INPUT_SYSTEM},
+                    New Control() {B.L_ALL_KOPFTEXT, B.ALL_KOPFTEXT}}
+                e.Graphics.DrawString(feld(0).Text, schrift, Brushes.Black, x, y)
+                If feld(1) IsNot Nothing Then
+                    e.Graphics.DrawString(feld(1).Text, schrift, Brushes.Black, New RectangleF(x + 150, y, e.MarginBounds.Width - 150, e.MarginBounds.Bottom - y))
+                End If
+                y += 1.5F * zeile
+            Next
+
+        ElseIf pageNr <= 1 + etagen.Count Then
+            'Geschossseite: Raumname, Länge x Breite, qm, Verlegeabstand, HK, Rohr
+            Dim etage = etagen(pageNr - 2)
+            Dim spalten() As Single = {0, 170, 270, 340, 430, 480}
+            e.Graphics.DrawString(B.getTextboxByString(etage & "_NAME").Text, titel, Brushes.Black, x, y)
+            y += 3 * zeile
+            Dim kopf() As String = {B.Label1.Text, B.Label2.Text, B.Label4.Text, B.Label30.Text, B.Label5.Text, B.Label3.Text}
+            For i = 0 To 5
+                e.Graphics.DrawString(kopf(i), schrift, Brushes.Black, x + spalten(i), y)
+            Next
+            y += 1.5F * zeile
+            For raum = 1 To 12
+                Dim r = etage & "_R" & raum
+                If Val(B.getTextboxByString(r & "_QM").Text) > 0 Then
+                    Dim werte() As String = {B.getTextboxByString(r).Text, B.getTextboxByString(r & "_L").Text & " x " & B.getTextboxByString(r & "_B").Text,
+                                             B.getTextboxByString(r & "_QM").Text, B.getcomboboxByString(r & "_VA").Text, B.getTextboxByString(r & "_HK").Text, B.getTextboxByString(r & "_HR").Text}
+                    For i = 0 To 5
+                        e.Graphics.DrawString(werte(i), schrift, Brushes.Black, x + spalten(i), y)
+                    Next
+                    y += zeile
+                End If
+            Next
+            y += zeile
+            e.Graphics.DrawString(B.Label10.Text, schrift, Brushes.Black, x, y + 4)
+            e.Graphics.DrawString(B.getTextboxByString(etage & "_QM").Text, schrift, Brushes.Black, x + spalten(2), y + 4)
+            e.Graphics.DrawString(B.getTextboxByString(etage & "_HK").Text, schrift, Brushes.Black, x + spalten(4), y + 4)
+            e.Graphics.DrawString(B.getTextboxByString(etage & "_HR").Text, schrift, Brushes.Black, x + spalten(5), y + 4)
+
+        Else
+            'Materialseite, aus der Datei, die WriteXML_new eben geschrieben hat
+            Dim seite = pageNr - 1 - etagen.Count
+            Dim datei As String = XML_PRINT
+            If File.Exists(FRM_BERECHNUNG.INPUT_FILENAME.Text) Then datei = FRM_BERECHNUNG.INPUT_FILENAME.Text & "_MAT.fxb"
+            Dim spalten() As Single = {0, 72, 150, 355, 395, 430, 460, 527, 577}
+            schrift = New Font("Arial", 8)
+            e.Graphics.DrawString(L_UEBERSCHRIFT.Text, titel, Brushes.Black, x, y)
+            y += 3 * zeile
+            Dim kopf As New List(Of String)
+            For i = 0 To 6
+                kopf.Add(DataGridView1.Columns(i).HeaderText)
+            Next
+            If chB_preis.Checked Then kopf.AddRange(New String() {"Preis", "Betrag"})
+            For i = 0 To kopf.Count - 1
+                e.Graphics.DrawString(kopf(i), schrift, Brushes.Black, x + spalten(i), y)
+            Next
+            y += 1.5F * zeile
+
+            Dim nav As XPathNodeIterator = New XPathDocument(datei).CreateNavigator().Select("/GALRAFEN-MATERIALAUFSTELLUNG/MATERIAL[SEITE='" & seite & "']")
+            Do While nav.MoveNext
+                Dim MAT = nav.Current.SelectSingleNode("MAT").Value
+                Dim MAT_GC = nav.Current.SelectSingleNode("MAT_GC").Value
+                Dim werte As New List(Of String) From {MAT, MAT_GC, nav.Current.SelectSingleNode("BEZ").Value, nav.Current.SelectSingleNode("MGE").Value,
+                                                       nav.Current.SelectSingleNode("EINHEIT").Value, nav.Current.SelectSingleNode("VPE").Value, nav.Current.SelectSingleNode("MGE_BE").Value}
+                If chB_preis.Checked Then
+                    ' Purchased articles are priced by their wholesaler number, own ones by MAT.
+                    If MAT.ToLower = str_zukauf.ToLower Then
+                        Num2 = Val(read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT_GC='" & MAT_GC & "']", XML_PRICE, "PRICE"))
+                    Else
+                        Num2 = Val(read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT='" & MAT & "']", XML_PRICE, "PRICE"))
+                    End If
+                    Num1 = Val(werte(3))
+                    Sum = Num1 * Num2
+                    GeSum += Sum
+                    werte.Add(Format(Num2, "0.00"))
+                    werte.Add(Format(Sum, "0.00"))
+                End If
+                For i = 0 To werte.Count - 1
+                    e.Graphics.DrawString(werte(i), schrift, Brushes.Black, x + spalten(i), y)
+                Next
+                y += zeile
+            Loop
+
+            If chB_preis.Checked And pageNr = maxPageNr Then
+                'Summen: netto, Mehrwertsteuer, brutto
+                Mehrwert = GeSum * Prozent / 100
+                MeWeSum = GeSum + Mehrwert
+                y += zeile
+                For Each summe In New String()() {New String() {"Netto", Format(GeSum, "0.00")},
+                                                  New String() {Prozent & " % " & mw_name, Format(Mehrwert, "0.00")},
+                                                  New String() {"Brutto", Format(MeWeSum, "0.00")}}
+                    y += 4
+                    e.Graphics.DrawString(summe(0), schrift, Brushes.Black, x + spalten(5), y)
+                    e.Graphics.DrawString(summe(1) & " " & waehrung, schrift, Brushes.Black, x + spalten(8), y)
+                    y += zeile
+                Next
+            End If
+        End If
+
+        e.Graphics.DrawString(pageNr & " / " & maxPageNr, schrift, Brushes.Black, e.MarginBounds.Right - 60, e.MarginBounds.Bottom + zeile)
+        pageNr += 1
+        e.HasMorePages = pageNr <= maxPageNr
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BTN_SEITENANSICHT.Click
         createprintpage()
         PrintDialog1.AllowSomePages = True
         PrintDialog1.AllowSelection = True
 
         If PrintDialog1.ShowDialog = DialogResult.OK Then
+            ' Mono's PrintDialog leaves its printing controller on the document, and Mono's preview
+            ' then keeps it and prints to the printer; the preview in turn leaves its own controller,
+            ' which a later print would use. A plain controller before and after keeps them apart.
+            PrintDocument1.PrintController = New StandardPrintController()
             If PrintPreviewDialog1.ShowDialog() = DialogResult.OK Then
                 PrintPreviewDialog1.BringToFront()
                 PrintPreviewDialog1.Focus()
             End If
+            PrintDocument1.PrintController = New StandardPrintController()
         End If
     End Sub
 
