@@ -22,8 +22,29 @@ Public Class StartTests
                          Assert.Equal(10, main.INPUT_SYSTEM.Items.Count)
                          Assert.Contains("FLOORTEC Gittermatte", main.INPUT_SYSTEM.Items.Cast(Of String))
                          Assert.Equal("Kellergeschoss", main.KG_NAME.Text)
+                         Assert.StartsWith("Fußbodenheizungsschnellkalkulation xcopyinstall - Assembly", main.Text)
+                         Assert.Equal(Today, CDate(main.ALL_DATUM.Text).Date)
+                         Assert.Equal(App.Settings.BEARBEITER, main.ALL_BEARBEITER.Text)
                          ' The AT price list keeps its fixed cabinet texts after translation.
                          Assert.Equal("bis 3", main.Label154.Text)
+                         UiThread.CloseAll()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartShowsTheChooserInsteadOfTranslating()
+        UiThread.Run(Sub()
+                         UiThread.CloseAll()
+                         App.Settings.SERIALOK = "TRUE"
+                         App.Settings.FIRSTSTART = "TRUE"
+                         App.Settings.KUNDE = "DE_GC"
+                         App.Settings.LANGUAGE = "EN"
+                         Dim main = App.Forms.FRM_BERECHNUNG
+                         main.Show()
+                         UiThread.Pump()
+                         Assert.True(App.Forms.FRM_LANG_CHOOSER.Visible)
+                         Assert.Equal("Systemwahl", main.L_INPUT_SYSTEM.Text)
+                         Assert.Equal(10, main.INPUT_SYSTEM.Items.Count)
                          UiThread.CloseAll()
                      End Sub)
     End Sub
