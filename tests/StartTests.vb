@@ -34,14 +34,7 @@ Public Class StartTests
     <Fact>
     Public Sub FirstStartShowsTheChooserInsteadOfTranslating()
         UiThread.Run(Sub()
-                         UiThread.CloseAll()
-                         App.Settings.SERIALOK = "TRUE"
-                         App.Settings.FIRSTSTART = "TRUE"
-                         App.Settings.KUNDE = "DE_GC"
-                         App.Settings.LANGUAGE = "EN"
-                         Dim main = App.Forms.FRM_BERECHNUNG
-                         main.Show()
-                         UiThread.Pump()
+                         Dim main = UiThread.StartMain("TRUE", "DE_GC", "EN", firstStart:="TRUE")
                          Assert.True(App.Forms.FRM_LANG_CHOOSER.Visible)
                          Assert.Equal("Systemwahl", main.L_INPUT_SYSTEM.Text)
                          Assert.Equal(10, main.INPUT_SYSTEM.Items.Count)

@@ -16,16 +16,8 @@ Public Class TranslationTests
     <Fact>
     Public Sub ControlWithoutEntryTakesThePreviousTranslation()
         UiThread.Run(Sub()
-                         UiThread.CloseAll()
-                         App.Settings.SERIALOK = "TRUE"
-                         App.Settings.FIRSTSTART = "FALSE"
-                         App.Settings.KUNDE = "DE_GC"
-                         App.Settings.LANGUAGE = "EN"
-                         Dim main = App.Forms.FRM_BERECHNUNG
                          Dim unknown As New Label With {.Name = "L_NOT_IN_FILE", .Text = "unchanged"}
-                         main.TAB_INFO.Controls.Add(unknown)
-                         main.Show()
-                         UiThread.Pump()
+                         Dim main = UiThread.StartMain("TRUE", "DE_GC", "EN", beforeShow:=Sub(form) form.TAB_INFO.Controls.Add(unknown))
                          Dim before = main.TAB_INFO.Controls.Cast(Of Control).TakeWhile(Function(c) c IsNot unknown).Last(Function(c) TypeOf c Is Label)
                          Assert.Equal(before.Text, unknown.Text)
                          UiThread.CloseAll()

@@ -48,13 +48,15 @@ Public Module UiThread
     ''' Starts the main form as the program does, on a copy whose licence settings this test
     ''' process sets itself.
     ''' </summary>
-    Public Function StartMain(serialOk As String, Optional kunde As String = "DE_GC", Optional language As String = "DE") As MiveLix.FRM_BERECHNUNG
+    Public Function StartMain(serialOk As String, Optional kunde As String = "DE_GC", Optional language As String = "DE",
+                              Optional firstStart As String = "FALSE", Optional beforeShow As Action(Of MiveLix.FRM_BERECHNUNG) = Nothing) As MiveLix.FRM_BERECHNUNG
         CloseAll()
         App.Settings.SERIALOK = serialOk
-        App.Settings.FIRSTSTART = "FALSE"
+        App.Settings.FIRSTSTART = firstStart
         App.Settings.KUNDE = kunde
         App.Settings.LANGUAGE = language
         Dim main = App.Forms.FRM_BERECHNUNG
+        If beforeShow IsNot Nothing Then beforeShow(main)
         main.Show()
         Pump()
         Return main
