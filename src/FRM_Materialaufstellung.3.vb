@@ -34,13 +34,6 @@ Partial Public Class FRM_Materialaufstellung
             e.Graphics.ScaleTransform(0.72F, 0.72F)
         End If
 
-        If pageNr = 1 Then
-            GeSum = 0
-            waehrung = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "WAEHRUNG")
-            mw_name = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST_NAME")
-            Prozent = Val(read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST"))
-        End If
-
         ' The floors with an area, in the order createprintpage counts them.
         Dim etagen As New List(Of String)
         For Each etage In New String() {"KG", "EG", "OG1", "OG2", "DG"}
@@ -48,6 +41,11 @@ Partial Public Class FRM_Materialaufstellung
         Next
 
         If pageNr = 1 Then
+            GeSum = 0
+            waehrung = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "WAEHRUNG")
+            mw_name = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST_NAME")
+            Prozent = Val(read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/SETTINGS", XML_PRICE, "MWST"))
+
             'Projektseite: Beschriftung und Inhalt aus dem Projektblatt
             e.Graphics.DrawString(B.Text, titel, Brushes.Black, x, y)
             y += 3 * zeile

@@ -37,7 +37,6 @@ Public Class CalculationTests
                                             "KG_FUGENSCHUTZPROFIL=4 KG_SCHUTZROHR=8 KG_FÜHRUNGSBÖGEN=8 KG_ESTRICHEMULSION=8 " &
                                             "KG_Rundprofil=0 KG_Multiset=0 KG_4er=1 KG_SCHRANK6er=1 " &
                                             "KG_THERMOSTAT=3 KG_KLEMMLEISTE=1 KG_STELLANTRIEBE=4 KG_Klemmverschraubungen=8")
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -53,7 +52,6 @@ Public Class CalculationTests
                          Assert.Equal({"125 mm", "250 mm"}, main.DG_R12_VA.Items.Cast(Of String).ToArray())
                          main.INPUT_SYSTEM.SelectedItem = "FLOORTEC Gittermatte"
                          Assert.Equal({"100 mm", "150 mm", "200 mm", "300 mm"}, main.OG1_R7_VA.Items.Cast(Of String).ToArray())
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -66,7 +64,6 @@ Public Class CalculationTests
                          main.EG_R1_B.Text = "vier"
                          Assert.Equal("", main.EG_R1_B.Text)
                          Assert.Equal("20", Field(main, "EG_R1_QM"))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -82,7 +79,6 @@ Public Class CalculationTests
                          ' it at the edge zone's 150 mm (77 m); the edge zone itself drops out.
                          AssertFields(main, "KG_R1_HR=154 KG_R2_QM=0 KG_R2_HR=0 KG_R2_HKL=0 KG_HK=2")
                          Assert.Contains("Randzone", main.KG_MEMO.Text)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -96,7 +92,6 @@ Public Class CalculationTests
                          Next
                          ' Six circuits make one 6er manifold, which AT_AT puts in the 9er cabinet.
                          AssertFields(main, "KG_HK=6 KG_6er=1 KG_SCHRANK6er= KG_SCHRANK9er=1")
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -108,7 +103,6 @@ Public Class CalculationTests
                          EnterRoom(main, "KG", 1, "5", "2", "200 mm")
                          EnterRoom(main, "KG", 2, "5", "2", "250 mm")
                          AssertFields(main, "KG_R1_HR=50 KG_R2_HR=40")
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -121,7 +115,6 @@ Public Class CalculationTests
                              EnterRoom(main, "KG", 1, "5", "8", "100 mm")
                              AssertFields(main, "KG_QM=40 KG_SCHUTZROHR=8")
                          Next
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -139,7 +132,6 @@ Public Class CalculationTests
                              Assert.True(Field(main, floor & "_R1_HK") = "", floor)
                              Assert.True(Field(main, floor & "_R1_HKL") = "", floor)
                          Next
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -168,7 +160,6 @@ Public Class CalculationTests
                          Assert.Equal("20", root.Descendants("QMVA125").Single().Value)
                          Assert.Equal("6", root.Descendants("QMVA250").Single().Value)
                          IO.File.Delete(path)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

@@ -47,7 +47,6 @@ Public Class ChooserTests
                          Assert.Equal("FALSE", App.Settings.SERIALOK)
                          Assert.Equal(kunde, App.Settings.KUNDE)
                          Assert.False(chooser.BTN_SAVE.Visible)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

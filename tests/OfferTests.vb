@@ -60,7 +60,6 @@ Public Class OfferTests
                          Assert.Equal("A.01", list.DataGridView1(7, 0).Value)
                          Assert.Equal("A.99.2", list.DataGridView1(7, 20).Value)
                          Assert.True(IO.File.Exists(App.Forms.FRM_BERECHNUNG.INPUT_FILENAME.Text))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -78,7 +77,6 @@ Public Class OfferTests
                              Assert.Equal("eigener Text", grid(2, i).Value)
                              Assert.Null(grid(1, i).Value)
                          Next
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -89,7 +87,6 @@ Public Class OfferTests
                          Dim i = grid.Rows.Add()
                          Commit(grid, 1, i, "GC-20191")
                          Assert.Equal({"FH-1701", "Heizkreisplan und Protokollmappe", "St", "1"}, {grid(0, i).Value, grid(2, i).Value, grid(4, i).Value, grid(5, i).Value})
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -103,7 +100,6 @@ Public Class OfferTests
                          Assert.Equal(5, CInt(grid(6, 0).Value))
                          Commit(grid, 3, 0, "viel")
                          Assert.Equal(0, CInt(grid(6, 0).Value))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -130,7 +126,6 @@ Public Class OfferTests
                          Assert.False(search.Visible)
                          Assert.Equal(rowsBefore + 1, grid.Rows.Count)
                          Assert.Equal("FH-1801|GC-20201|Rohrschere bis 32 mm||St|1|||", Row(list, "FH-1801"))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -149,7 +144,6 @@ Public Class OfferTests
                                  Assert.Equal("Montage nach Aufwand", rows.Last().Cells(2).Value)
                              End Using
                          Next
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

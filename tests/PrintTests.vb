@@ -24,7 +24,6 @@ Public Class PrintTests
                          Assert.Equal(5, PrintedPages(list))
                          Assert.Equal(5, Member(list, "maxPageNr"))
                          Assert.Equal(1, Member(list, "pageNr"))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -39,7 +38,6 @@ Public Class PrintTests
                          Assert.Equal(19.0, CDbl(Member(list, "Prozent")))
                          Assert.Equal(2072.04 * 1.19, CDbl(Member(list, "MeWeSum")), 2)
                          Assert.Equal("EUR", Member(list, "waehrung"))
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

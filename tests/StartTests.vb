@@ -9,7 +9,6 @@ Public Class StartTests
                          Assert.False(main.BTN_ANGEBOT.Enabled)
                          Assert.Equal(0, main.INPUT_SYSTEM.Items.Count)
                          Assert.Contains("~~ missing Serial ~~ xcopyinstall - Assembly" & App.Application.Info.Version.ToString, App.Forms.FRM_LANG_CHOOSER.Text)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -27,7 +26,6 @@ Public Class StartTests
                          Assert.Equal(App.Settings.BEARBEITER, main.ALL_BEARBEITER.Text)
                          ' The AT price list keeps its fixed cabinet texts after translation.
                          Assert.Equal("bis 3", main.Label154.Text)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -38,7 +36,6 @@ Public Class StartTests
                          Assert.True(App.Forms.FRM_LANG_CHOOSER.Visible)
                          Assert.Equal("Systemwahl", main.L_INPUT_SYSTEM.Text)
                          Assert.Equal(10, main.INPUT_SYSTEM.Items.Count)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

@@ -9,7 +9,6 @@ Public Class TranslationTests
                          Assert.StartsWith("Underfloor heating quick calculation xcopyinstall", main.Text)
                          ' Floor names are taken from the translated tab captions.
                          Assert.Equal("Ground floor", main.EG_NAME.Text)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -20,7 +19,6 @@ Public Class TranslationTests
                          Dim main = UiThread.StartMain("TRUE", "DE_GC", "EN", beforeShow:=Sub(form) form.TAB_INFO.Controls.Add(unknown))
                          Dim before = main.TAB_INFO.Controls.Cast(Of Control).TakeWhile(Function(c) c IsNot unknown).Last(Function(c) TypeOf c Is Label)
                          Assert.Equal(before.Text, unknown.Text)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 
@@ -34,7 +32,6 @@ Public Class TranslationTests
                              main = App.Forms.FRM_BERECHNUNG
                          End Try
                          Assert.Equal(0, main.INPUT_SYSTEM.Items.Count)
-                         UiThread.CloseAll()
                      End Sub)
     End Sub
 End Class

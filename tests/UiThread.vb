@@ -62,8 +62,8 @@ Public Module UiThread
         Return main
     End Function
 
-    ''' <summary>Closes every open form, so that the next test gets new default instances.</summary>
-    Public Sub CloseAll()
+    ''' <summary>Closes every open form, so that the test gets new default instances.</summary>
+    Private Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
             f.Dispose()
