@@ -14,6 +14,14 @@ Partial Public Class FRM_Materialaufstellung
         ' CellValidated
         '----------------------------------------------------
 
+        ' Mono raises CellValidated while the edited cell still holds its value from before the
+        ' edit, and stores the edited value (in the new row, makes it a real row) only afterwards:
+        ' run again once it has.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView1.IsCurrentCellInEditMode AndAlso DataGridView1.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
+            BeginInvoke(New Action(Sub() dataGridView1_CellChange(sender, e)))
+            Exit Sub
+        End If
+
         DataGridView1.Item(e.ColumnIndex, e.RowIndex).Style.SelectionBackColor = Color.Green
 
         ' An empty cell ends the handler here, so clearing a cell never triggers a lookup or

@@ -28,10 +28,17 @@ Public Class OfferTests
         Return Nothing
     End Function
 
-    ''' <summary>Sets a cell and lets the grid raise CellValidated, as leaving the edited cell does.</summary>
-    Friend Shared Sub Commit(grid As DataGridView, column As Integer, rowIndex As Integer, value As Object)
-        grid(column, rowIndex).Value = value
-        Raise(grid, "OnCellValidated", New DataGridViewCellEventArgs(column, rowIndex))
+    ''' <summary>
+    ''' Edits a cell as a user does: enters it, types the value or picks it from the list, and
+    ''' leaves it for another cell of the row.
+    ''' </summary>
+    Friend Shared Sub Edit(grid As DataGridView, column As Integer, rowIndex As Integer, value As String)
+        grid.CurrentCell = grid(column, rowIndex)
+        grid.BeginEdit(True)
+        Dim combo = TryCast(grid.EditingControl, ComboBox)
+        If combo IsNot Nothing Then combo.SelectedItem = value Else grid.EditingControl.Text = value
+        grid.CurrentCell = grid(7, rowIndex)
+        UiThread.Pump()
     End Sub
 
     Friend Shared Sub Raise(grid As DataGridView, method As String, args As DataGridViewCellEventArgs)
@@ -64,16 +71,16 @@ Public Class OfferTests
     End Sub
 
     <Fact>
-    Public Sub ArticleNumberInColumnZeroFillsTheRowButTextAndPurchaseRowsKeepTheirs()
+    Public Sub ArticlePickedInColumnZeroFillsTheRowButTextAndPurchaseRowsKeepTheirs()
         UiThread.Run(Sub()
-                         Dim grid = OfferTests.OpenOffer().DataGridView1
-                         Dim i = grid.Rows.Add()
-                         Commit(grid, 0, i, "FH-1505")
-                         Assert.Equal({"GC-20175", "Raumthermostat 230 V", "St", "1"}, {grid(1, i).Value, grid(2, i).Value, grid(4, i).Value, grid(5, i).Value})
+                         Dim list = OfferTests.OpenOffer()
+                         Dim grid = list.DataGridView1
+                         Edit(grid, 0, grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "GC-48212").Index, "FH-1609")
+                         Assert.Equal("FH-1609|GC-20182|Unterputzschrank für 9 Kreise|2|St|1|2|A.99.2|auto", Row(list, "FH-1609"))
                          For Each kept In {"t", "ZUKAUF"}
-                             i = grid.Rows.Add()
-                             grid(2, i).Value = "eigener Text"
-                             Commit(grid, 0, i, kept)
+                             Dim i = grid.NewRowIndex
+                             Edit(grid, 2, i, "eigener Text")
+                             Edit(grid, 0, i, kept)
                              Assert.Equal("eigener Text", grid(2, i).Value)
                              Assert.Null(grid(1, i).Value)
                          Next
@@ -81,12 +88,14 @@ Public Class OfferTests
     End Sub
 
     <Fact>
-    Public Sub WholesalerNumberInColumnOneFillsTheRow()
+    Public Sub WholesalerNumberInColumnOneFillsTheRowAndTheNewRow()
         UiThread.Run(Sub()
-                         Dim grid = OfferTests.OpenOffer().DataGridView1
-                         Dim i = grid.Rows.Add()
-                         Commit(grid, 1, i, "GC-20191")
-                         Assert.Equal({"FH-1701", "Heizkreisplan und Protokollmappe", "St", "1"}, {grid(0, i).Value, grid(2, i).Value, grid(4, i).Value, grid(5, i).Value})
+                         Dim list = OfferTests.OpenOffer()
+                         Dim grid = list.DataGridView1
+                         Edit(grid, 1, grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "GC-48212").Index, "GC-20202")
+                         Assert.Equal("FH-1802|GC-20202|Abrollvorrichtung Heizrohr|2|St|1|2|A.99.2|auto", Row(list, "FH-1802"))
+                         Edit(grid, 1, grid.NewRowIndex, "GC-20184")
+                         Assert.Equal("FH-1616|GC-20184|Unterputzschrank für 16 Kreise||St|1|||", Row(list, "FH-1616"))
                      End Sub)
     End Sub
 
@@ -94,12 +103,14 @@ Public Class OfferTests
     Public Sub QuantityOrPackChangeRecomputesThePacks()
         UiThread.Run(Sub()
                          Dim grid = OfferTests.OpenOffer().DataGridView1
-                         Commit(grid, 3, 0, "450")
-                         Assert.Equal(3, CInt(grid(6, 0).Value))
-                         Commit(grid, 5, 0, "100")
-                         Assert.Equal(5, CInt(grid(6, 0).Value))
-                         Commit(grid, 3, 0, "viel")
-                         Assert.Equal(0, CInt(grid(6, 0).Value))
+                         Edit(grid, 3, 0, "650")
+                         Assert.Equal(4, CInt(grid(6, 0).Value))
+                         Edit(grid, 5, 0, "100")
+                         Assert.Equal(7, CInt(grid(6, 0).Value))
+                         ' A quantity that is no number leaves no packs.
+                         Dim i = grid.NewRowIndex
+                         Edit(grid, 3, i, "viel")
+                         Assert.Equal(CObj(0), grid(6, i).Value)
                      End Sub)
     End Sub
 
