@@ -37,10 +37,14 @@ Partial Public Class FRM_BERECHNUNG
             ' With amount 120 and factor 4, the quotient box shows 30.
             KG_R8_HKL.Text = is_leer(KG_R8_HR.Text) / is_leer(KG_R8_HK.Text)
         Else
-            ' Any amount that is not a number is cleared instead of being added, so the total is
-            ' not recomputed from it. Clearing the box raises this handler again with empty text,
+            ' Any amount that is not a number is cleared instead of being added, so it adds nothing
+            ' when the total is recomputed. Clearing the box raises this handler again with empty text,
             ' and that run takes this branch too.
             KG_R8_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
+                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
+                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
+                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
 
 
