@@ -28,11 +28,11 @@ Partial Public Class FRM_BERECHNUNG
                 OG2_R8_HKL.Text = is_leer(OG2_R8_HR.Text) / is_leer(OG2_R8_HK.Text)
             End If
         Else
-            ' Any non-numeric entry is cleared here, including an emptied box, and this path does
-            ' not recalculate the floor total. The total therefore keeps the sum from the last
-            ' numeric entry. Clearing changes Text, which raises TextChanged again; the empty text
-            ' fails IsNumeric and lands here once more.
+            ' Any non-numeric entry is cleared here, including an emptied box, and the floor total
+            ' is then rebuilt without this room. Clearing changes Text, which raises TextChanged
+            ' again; the empty text fails IsNumeric and lands here once more.
             OG2_R8_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     Private Sub OG2_R9_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R9_HR.TextChanged
