@@ -16,7 +16,7 @@ Partial Public Class FRM_BERECHNUNG
             CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
             CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
             CDbl(Is_leer(DG_R12_HR.Text))
-            If STYLE <> "R" Then
+            If STYLE <> "R" AndAlso CDbl(Is_leer(DG_R8_HK.Text)) <> 0 Then
                 ' Loop length is HR divided by HK, e.g. 80 in HR and 2 in HK give 40 in HKL.
                 DG_R8_HKL.Text = Is_leer(DG_R8_HR.Text) / Is_leer(DG_R8_HK.Text)
             End If
@@ -31,7 +31,7 @@ Partial Public Class FRM_BERECHNUNG
             CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
             CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
             CDbl(Is_leer(DG_R12_HR.Text))
-            If STYLE <> "R" Then
+            If STYLE <> "R" AndAlso CDbl(Is_leer(DG_R9_HK.Text)) <> 0 Then
                 DG_R9_HKL.Text = Is_leer(DG_R9_HR.Text) / Is_leer(DG_R9_HK.Text)
             End If
         Else : DG_R9_HR.Text = ""
@@ -45,7 +45,7 @@ Partial Public Class FRM_BERECHNUNG
             CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
             CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
             CDbl(Is_leer(DG_R12_HR.Text))
-            If STYLE <> "R" Then
+            If STYLE <> "R" AndAlso CDbl(Is_leer(DG_R10_HK.Text)) <> 0 Then
                 DG_R10_HKL.Text = Is_leer(DG_R10_HR.Text) / Is_leer(DG_R10_HK.Text)
             End If
         Else : DG_R10_HR.Text = ""
@@ -59,7 +59,7 @@ Partial Public Class FRM_BERECHNUNG
             CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
             CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
             CDbl(Is_leer(DG_R12_HR.Text))
-            If STYLE <> "R" Then
+            If STYLE <> "R" AndAlso CDbl(Is_leer(DG_R11_HK.Text)) <> 0 Then
                 DG_R11_HKL.Text = Is_leer(DG_R11_HR.Text) / Is_leer(DG_R11_HK.Text)
             End If
         Else : DG_R11_HR.Text = ""
@@ -73,7 +73,7 @@ Partial Public Class FRM_BERECHNUNG
             CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
             CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
             CDbl(Is_leer(DG_R12_HR.Text))
-            If STYLE <> "R" Then
+            If STYLE <> "R" AndAlso CDbl(Is_leer(DG_R12_HK.Text)) <> 0 Then
                 DG_R12_HKL.Text = Is_leer(DG_R12_HR.Text) / Is_leer(DG_R12_HK.Text)
             End If
         Else : DG_R12_HR.Text = ""
@@ -261,7 +261,7 @@ Partial Public Class FRM_BERECHNUNG
         ' Each circuit takes two guide bends, one actuator and two clamp fittings, e.g. 5 circuits
         ' give 10 bends, 5 actuators and 10 fittings. Text that cannot be converted to a number
         ' throws InvalidCastException here.
-        KG_FÜHRUNGSBÖGEN.Text = KG_HK.Text * 2
+        KG_FÜHRUNGSBÖGEN.Text = Is_leer(KG_HK.Text) * 2
 
         'Massen automatisch zurücksetzen
         KG_2er.Text = ""
@@ -275,10 +275,10 @@ Partial Public Class FRM_BERECHNUNG
         KG_10er.Text = ""
         KG_11er.Text = ""
         KG_12er.Text = ""
-        Verteiler("KG", KG_HK.Text)
+        Verteiler("KG", Is_leer(KG_HK.Text))
 
         KG_STELLANTRIEBE.Text = KG_HK.Text
-        KG_Klemmverschraubungen.Text = KG_HK.Text * 2
+        KG_Klemmverschraubungen.Text = Is_leer(KG_HK.Text) * 2
 
     End Sub
 
