@@ -22,7 +22,11 @@ Partial Public Class FRM_BERECHNUNG
                 ' The total comes first, then this row's ratio HR / HK. For example, HR 60 with HK
                 ' 4 gives 15.
                 KG_HK.Text = Aufrunden(CDbl(is_leer(KG_R1_HK.Text)) + CDbl(is_leer(KG_R2_HK.Text)) + CDbl(is_leer(KG_R3_HK.Text)) + CDbl(is_leer(KG_R4_HK.Text)) + CDbl(is_leer(KG_R5_HK.Text)) + CDbl(is_leer(KG_R6_HK.Text)) + CDbl(is_leer(KG_R7_HK.Text)) + CDbl(is_leer(KG_R8_HK.Text)) + CDbl(is_leer(KG_R9_HK.Text)) + CDbl(is_leer(KG_R10_HK.Text)) + CDbl(is_leer(KG_R11_HK.Text)) + is_leer(KG_R12_HK.Text))
-                KG_R1_HKL.Text = is_leer(KG_R1_HR.Text) / is_leer(KG_R1_HK.Text)
+                If CDbl(is_leer(KG_R1_HK.Text)) <> 0 Then
+                    KG_R1_HKL.Text = is_leer(KG_R1_HR.Text) / is_leer(KG_R1_HK.Text)
+                Else
+                    KG_R1_HKL.Text = ""
+                End If
             Else
                 ' Writing 0 raises this handler again. The second pass sees numeric text and
                 ' recomputes KG_HK with this row counted as zero, so any non-numeric entry ends up
@@ -47,7 +51,11 @@ Partial Public Class FRM_BERECHNUNG
         Else
             If IsNumeric(EG_R1_HK.Text) Then
                 EG_HK.Text = Aufrunden(CDbl(is_leer(EG_R1_HK.Text)) + CDbl(is_leer(EG_R2_HK.Text)) + CDbl(is_leer(EG_R3_HK.Text)) + CDbl(is_leer(EG_R4_HK.Text)) + CDbl(is_leer(EG_R5_HK.Text)) + CDbl(is_leer(EG_R6_HK.Text)) + CDbl(is_leer(EG_R7_HK.Text)) + CDbl(is_leer(EG_R8_HK.Text)) + CDbl(is_leer(EG_R9_HK.Text)) + CDbl(is_leer(EG_R10_HK.Text)) + CDbl(is_leer(EG_R11_HK.Text)) + CDbl(is_leer(EG_R12_HK.Text)))
-                EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
+                If CDbl(is_leer(EG_R1_HK.Text)) <> 0 Then
+                    EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
+                Else
+                    EG_R1_HKL.Text = ""
+                End If
             Else
                 ' Replacing the text re-enters this handler, which then takes the numeric branch
                 ' and refreshes EG_HK with this row as zero.
@@ -292,7 +300,11 @@ Partial Public Class FRM_BERECHNUNG
                 ' This assignment cascades into OG1_HK_TextChanged as well, so every derived OG1
                 ' quantity follows each change to row 1.
                 OG1_HK.Text = Aufrunden(CDbl(is_leer(OG1_R1_HK.Text)) + CDbl(is_leer(OG1_R2_HK.Text)) + CDbl(is_leer(OG1_R3_HK.Text)) + CDbl(is_leer(OG1_R4_HK.Text)) + CDbl(is_leer(OG1_R5_HK.Text)) + CDbl(is_leer(OG1_R6_HK.Text)) + CDbl(is_leer(OG1_R7_HK.Text)) + CDbl(is_leer(OG1_R8_HK.Text)) + CDbl(is_leer(OG1_R9_HK.Text)) + CDbl(is_leer(OG1_R10_HK.Text)) + CDbl(is_leer(OG1_R11_HK.Text)) + CDbl(is_leer(OG1_R12_HK.Text)))
-                OG1_R1_HKL.Text = is_leer(OG1_R1_HR.Text) / is_leer(OG1_R1_HK.Text)
+                If CDbl(is_leer(OG1_R1_HK.Text)) <> 0 Then
+                    OG1_R1_HKL.Text = is_leer(OG1_R1_HR.Text) / is_leer(OG1_R1_HK.Text)
+                Else
+                    OG1_R1_HKL.Text = ""
+                End If
             Else
                 ' Writing 0 re-raises this handler. The numeric pass then recomputes OG1_HK and,
                 ' through it, all derived OG1 fields.
@@ -427,7 +439,11 @@ Partial Public Class FRM_BERECHNUNG
         Else
             If IsNumeric(OG2_R1_HK.Text) Then
                 OG2_HK.Text = Aufrunden(CDbl(is_leer(OG2_R1_HK.Text)) + CDbl(is_leer(OG2_R2_HK.Text)) + CDbl(is_leer(OG2_R3_HK.Text)) + CDbl(is_leer(OG2_R4_HK.Text)) + CDbl(is_leer(OG2_R5_HK.Text)) + CDbl(is_leer(OG2_R6_HK.Text)) + CDbl(is_leer(OG2_R7_HK.Text)) + CDbl(is_leer(OG2_R8_HK.Text)) + CDbl(is_leer(OG2_R9_HK.Text)) + CDbl(is_leer(OG2_R10_HK.Text)) + CDbl(is_leer(OG2_R11_HK.Text)) + CDbl(is_leer(OG2_R12_HK.Text)))
-                OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)
+                If CDbl(is_leer(OG2_R1_HK.Text)) <> 0 Then
+                    OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)
+                Else
+                    OG2_R1_HKL.Text = ""
+                End If
             Else
                 ' Writing 0 re-raises this handler, which then recomputes OG2_HK with this row as
                 ' zero.
