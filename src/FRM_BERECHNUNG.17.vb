@@ -51,7 +51,11 @@ Partial Public Class FRM_BERECHNUNG
 
             DG_HK.Text = Aufrunden(hk_summe_dg)
             ' The length is the HR value divided by the HK value, e.g. 120 and 4 give 30.
-            DG_R1_HKL.Text = is_leer(DG_R1_HR.Text) / is_leer(DG_R1_HK.Text)
+            If CDbl(is_leer(DG_R1_HK.Text)) <> 0 Then
+                DG_R1_HKL.Text = is_leer(DG_R1_HR.Text) / is_leer(DG_R1_HK.Text)
+            Else
+                DG_R1_HKL.Text = ""
+            End If
         Else
             ' Assigning the Integer 0 stores the text "0", which passes IsNumeric on the next
             ' event.
