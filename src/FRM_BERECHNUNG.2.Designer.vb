@@ -356,6 +356,7 @@ Partial Class FRM_BERECHNUNG
         Me.ALL_BEARBEITER.AutoCompleteCustomSource.AddRange(New String() {"ADLER, Bernd", "BAUER, Claus", "BERGMANN, Dirk", "BRANDT, Emil", "DIETZ, Frieda", "EBERT, Georg", "FISCHER, Helga", "FUCHS, Ingo", "GRAF, Jana", "HAHN, Karl", "HOFFMANN, Lena", "KRAUSE, Martin", "LANGE, Nina", "LORENZ, Otto", "MAIER, Paula", "NEUMANN, Rainer", "POHL, Sabine", "RICHTER, Tobias", "ROTH, Ute", "SCHULZ, Volker", "SEIDEL, Walter", "TIMM, Yvonne", "UHLIG, Zora", "VOGEL, Anna", "WEBER, Bruno"})
         Me.ALL_BEARBEITER.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.ALL_BEARBEITER.FormattingEnabled = True
+        Me.ALL_BEARBEITER.Items.AddRange(New Object() {"ADLER, Bernd", "BAUER, Claus", "BERGMANN, Dirk", "BRANDT, Emil", "DIETZ, Frieda", "EBERT, Georg", "FISCHER, Helga", "FUCHS, Ingo", "GRAF, Jana", "HAHN, Karl", "HOFFMANN, Lena", "KRAUSE, Martin", "LANGE, Nina", "LORENZ, Otto", "MAIER, Paula", "NEUMANN, Rainer", "POHL, Sabine", "RICHTER, Tobias", "ROTH, Ute", "SCHULZ, Volker", "SEIDEL, Walter", "TIMM, Yvonne", "UHLIG, Zora", "VOGEL, Anna", "WEBER, Bruno"})
         Me.ALL_BEARBEITER.Location = New System.Drawing.Point(458, 149)
         Me.ALL_BEARBEITER.Name = "ALL_BEARBEITER"
         Me.ALL_BEARBEITER.Size = New System.Drawing.Size(306, 21)
