@@ -83,7 +83,7 @@ Partial Public Class FRM_BERECHNUNG
                     getTextboxByString(NEXT_ERDGESCHOSS_R).Text = Runden_Komma(is_leer(getTextboxByString(NEXT_EGRAUM_LAENGE1).Text) * is_leer(getTextboxByString(NEXT_EGRAUM_BREITE1).Text))
 
                     'Heizrohrberechnung des nächsten Raums
-                    getTextboxByString(NEXT_ERDGESCHOSS_HK).Text = CStr(HEIZROHR(getcomboboxByString(NEXT_RAUM_SYSTEM).Text, getTextboxByString(NEXT_ERDGESCHOSS_R).Text))
+                    getTextboxByString(ETAGE + "_R" + CStr(CDbl(RAUM) + 1) + "_HR").Text = CStr(HEIZROHR(getcomboboxByString(NEXT_RAUM_SYSTEM).Text, getTextboxByString(NEXT_ERDGESCHOSS_R).Text))
 
                     'Heizkreisanzahl
                     getTextboxByString(NEXT_ERDGESCHOSS_HK).Text = Aufrunden(getTextboxByString(NEXT_ERDGESCHOSS_R).Text / 25.26)
