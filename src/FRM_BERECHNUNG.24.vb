@@ -170,6 +170,7 @@ Partial Public Class FRM_BERECHNUNG
         Dim navigator As XPath.XPathNavigator = f.CreateNavigator()
 
         For Each ctrl As Control In ctrls
+            translation = ctrl.Text
             If TypeOf ctrl Is Label Then
                 Dim iter As XPath.XPathNodeIterator = navigator.Select("/TRANSLATION/BERECHNUNG/LABEL[NAME='" + ctrl.Name + "']")
 
@@ -612,16 +613,17 @@ Partial Public Class FRM_BERECHNUNG
 
         Catch
             ' Shown for every exception raised in the Try block, not only for network errors.
-            MsgBox(read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='NO_NETWORK']", Translationfile, My.Settings.LANGUAGE), MsgBoxStyle.Critical, "Netzwerkzugriff auf " + My.Application.Deployment.UpdateLocation.Host.ToString + My.Application.Deployment.UpdateLocation.AbsolutePath.ToString)
+            MsgBox(read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='NO_NETWORK']", Translationfile, My.Settings.LANGUAGE), MsgBoxStyle.Critical, "Netzwerkzugriff auf " + If(My.Application.IsNetworkDeployed, My.Application.Deployment.UpdateLocation.Host.ToString + My.Application.Deployment.UpdateLocation.AbsolutePath.ToString, ""))
         End Try
     End Sub
 
     ''' <summary>
-    ''' InputBox returns an empty string on Cancel, and that empty string is stored and inserted
-    ''' like any other name.
+    ''' InputBox returns an empty string on Cancel, and then nothing is stored or inserted.
     ''' </summary>
     Private Sub Button1_Click_3(sender As Object, e As EventArgs) Handles BTN_BEARBEITER.Click
-        My.Settings.BEARBEITER = InputBox(read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_LABEL']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_STANDARD']", Translationfile, My.Settings.LANGUAGE))
+        Dim eingabe As String = InputBox(read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_LABEL']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_STANDARD']", Translationfile, My.Settings.LANGUAGE))
+        If eingabe = "" Then Exit Sub
+        My.Settings.BEARBEITER = eingabe
         My.Settings.EINGABE_BEARBEITER = "TRUE"
         ' The name is inserted at the top of the list, and an existing entry with the same name is
         ' left in place.

@@ -13,12 +13,11 @@ Public Class TranslationTests
     End Sub
 
     <Fact>
-    Public Sub ControlWithoutEntryTakesThePreviousTranslation()
+    Public Sub ControlWithoutEntryKeepsItsText()
         UiThread.Run(Sub()
                          Dim unknown As New Label With {.Name = "L_NOT_IN_FILE", .Text = "unchanged"}
-                         Dim main = UiThread.StartMain("TRUE", "DE_GC", "EN", beforeShow:=Sub(form) form.TAB_INFO.Controls.Add(unknown))
-                         Dim before = main.TAB_INFO.Controls.Cast(Of Control).TakeWhile(Function(c) c IsNot unknown).Last(Function(c) TypeOf c Is Label)
-                         Assert.Equal(before.Text, unknown.Text)
+                         UiThread.StartMain("TRUE", "DE_GC", "EN", beforeShow:=Sub(form) form.TAB_INFO.Controls.Add(unknown))
+                         Assert.Equal("unchanged", unknown.Text)
                      End Sub)
     End Sub
 
