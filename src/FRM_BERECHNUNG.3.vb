@@ -41,10 +41,10 @@ Partial Public Class FRM_BERECHNUNG
         ' UTF-8, which covers tag names with umlauts such as DÄMMUNG and FÜHRUNGSBÖGEN.
         fmlSettings = New XmlWriterSettings
         fmlSettings.Indent = True
-        ' Creating the writer creates the file, or empties an existing one, straight away. From
-        ' here on an exception leaves a truncated file on disk. The content is complete only after
-        ' Close.
-        fmlXml = Xml.XmlWriter.Create(fmlfile, fmlSettings)
+        ' The document is built in memory first. The file is created, or an existing one replaced,
+        ' only after Close, so an exception before then leaves the file on disk as it was.
+        Dim fmlBuffer As New MemoryStream
+        fmlXml = Xml.XmlWriter.Create(fmlBuffer, fmlSettings)
 
         ' Writes the XML declaration, which has to come before the first element.
         fmlXml.WriteStartDocument()
@@ -250,8 +250,8 @@ Partial Public Class FRM_BERECHNUNG
         ' SUM is the only manifold value computed at save time. It is the total of the eleven
         ' counts; for example, converted values 2, 1 and nine zeros give 3. Each box goes through
         ' is_leer before CDbl. CDbl parses with the current culture and throws
-        ' InvalidCastException on text it can't read, which stops the save after the file was
-        ' already created.
+        ' InvalidCastException on text it can't read, which stops the save before the file is
+        ' written.
         fmlXml.WriteElementString("SUM", CStr(CDbl(is_leer(KG_2er.Text)) + CDbl(is_leer(KG_3er.Text)) + CDbl(is_leer(KG_4er.Text)) + CDbl(is_leer(KG_5er.Text)) + CDbl(is_leer(KG_6er.Text)) + CDbl(is_leer(KG_7er.Text)) + CDbl(is_leer(KG_8er.Text)) + CDbl(is_leer(KG_9er.Text)) + CDbl(is_leer(KG_10er.Text)) + CDbl(is_leer(KG_11er.Text)) + CDbl(is_leer(KG_12er.Text))))
         ' The cabinet counts are not part of SUM. They are written as typed, still inside
         ' VERTEILER.
@@ -422,7 +422,7 @@ Partial Public Class FRM_BERECHNUNG
         fmlXml.WriteElementString("XIer", EG_11er.Text)
         fmlXml.WriteElementString("XIIer", EG_12er.Text)
         ' Computed like the KG total. An unreadable box here stops the save with KG already
-        ' written to the file.
+        ' written to the buffer.
         fmlXml.WriteElementString("SUM", CStr(CDbl(is_leer(EG_2er.Text)) + CDbl(is_leer(EG_3er.Text)) + CDbl(is_leer(EG_4er.Text)) + CDbl(is_leer(EG_5er.Text)) + CDbl(is_leer(EG_6er.Text)) + CDbl(is_leer(EG_7er.Text)) + CDbl(is_leer(EG_8er.Text)) + CDbl(is_leer(EG_9er.Text)) + CDbl(is_leer(EG_10er.Text)) + CDbl(is_leer(EG_11er.Text)) + CDbl(is_leer(EG_12er.Text))))
         fmlXml.WriteElementString("SCHRANK3er", EG_SCHRANK3er.Text)
         fmlXml.WriteElementString("SCHRANK6er", EG_SCHRANK6er.Text)
@@ -950,9 +950,9 @@ Partial Public Class FRM_BERECHNUNG
         ' WriteEndDocument also closes any element still open. An unbalanced start and end above
         ' therefore shows up as wrong nesting in the file rather than as an exception.
         fmlXml.WriteEndDocument()
-        ' Close flushes the buffered output and releases the file. Until this runs the file stays
-        ' open and may be incomplete.
+        ' Close flushes the buffered output into memory. Only then is the file written in one step.
         fmlXml.Close()
+        File.WriteAllBytes(fmlfile, fmlBuffer.ToArray())
     End Function
 
 End Class
