@@ -39,9 +39,15 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             ' Assigning empty text raises TextChanged again. Empty text fails IsNumeric, so that
-            ' call also lands here and the box stays empty. EG_HR is not recomputed on this path,
-            ' so the floor total changes only when a numeric value is entered.
+            ' call also lands here and the box stays empty. EG_HR is recomputed on this path too,
+            ' so the floor total no longer includes the removed value.
             Me.EG_R8_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
+                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
+                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
+                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
+                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
+                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
     End Sub
 
