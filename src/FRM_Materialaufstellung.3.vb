@@ -228,6 +228,7 @@ Partial Public Class FRM_Materialaufstellung
 
             ' If several entries share the same NAME, the last match wins because each pass
             ' overwrites newtext.
+            newtext = ctrl.Text
             While iter.MoveNext()
                 node = iter.Current
                 newtext = node.SelectSingleNode(If(language, "")).Value
