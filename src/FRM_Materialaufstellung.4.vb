@@ -180,7 +180,7 @@ Partial Public Class FRM_Materialaufstellung
                 'ERSTELLUNG
                 Material = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT='" & Einzelmaterial & "']", XML_PRICE, "MAT_GC")
 
-                Multiplikator = read_xml("/TRANSLATION/" & My.Settings.KUNDE & "/" & Bereich & "/MATCH[MAT='" & Einzelmaterial & "']", Matmatchfile, "MULTI")
+                Multiplikator = nodeIter.Current.SelectSingleNode("MULTI").ToString
 
                 Zukaufmaterial = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT='" & Einzelmaterial & "']", XML_PRICE, "BEZ")
                 VPE = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT='" & Einzelmaterial & "']", XML_PRICE, "VPE")
@@ -189,7 +189,7 @@ Partial Public Class FRM_Materialaufstellung
             Else
                 'ZUKAUF
 
-                Multiplikator = read_xml("/TRANSLATION/" & My.Settings.KUNDE & "/" & Bereich & "/MATCH[MAT1='" & Material & "']", Matmatchfile, "MULTI")
+                Multiplikator = nodeIter.Current.SelectSingleNode("MULTI").ToString
 
                 Zukaufmaterial = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT_GC='" & Material & "']", XML_PRICE, "BEZ")
                 VPE = read_xml("/GALRAFEN-MATTSTAMM/" & My.Settings.KUNDE & "/MATERIAL[MAT_GC='" & Material & "']", XML_PRICE, "VPE")
