@@ -195,7 +195,7 @@ Partial Public Class FRM_Materialaufstellung
             XML.WriteEndElement()
 
 
-            If row_index = row_max Then
+            If row_index = row_max AndAlso row_cnt < DataGridView1.Rows.Count - 2 Then
                 row_index = 0
                 row_cnt += 1 'Damit die Zeile nicht doppelt dargestellt wird...
                 page_first += 1
