@@ -34,10 +34,13 @@ Public Class Materialsuche
                 ' Both sides are lowercased and wrapped in "*", so this is a case-insensitive
                 ' substring match: "rohr" matches "Heizrohr 16x2". The characters ?, # and [ in
                 ' the search text act as Like wildcards.
-                If BEZ.ToString.ToLower Like "*" & suche.ToString.ToLower & "*" Then
-                    DataGridView1.Rows.Add(MAT, MAT_GC, BEZ, EINH, VPE, PRICE)
+                Try
+                    If BEZ.ToString.ToLower Like "*" & suche.ToString.ToLower & "*" Then
+                        DataGridView1.Rows.Add(MAT, MAT_GC, BEZ, EINH, VPE, PRICE)
 
-                End If
+                    End If
+                Catch ex As ArgumentException
+                End Try
             End If
             Loop
     End Function
@@ -79,6 +82,7 @@ Public Class Materialsuche
                 GoTo x
             End If
 
+            str = ctrl.Text
             Do While XP_Iterator.MoveNext()
                 str = XP_Iterator.Current.SelectSingleNode(language & "").Value
             Loop
@@ -113,7 +117,7 @@ x:          FRM_LADEBALKEN.ProgressBar1.Value = 100
     ''' Only a click in the article number column transfers the row, and the price is not copied.
     ''' </summary>
     Private Sub dataGridView1_click(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             FRM_Materialaufstellung.DataGridView1.Rows.Add(DataGridView1.Item(0, e.RowIndex).Value, DataGridView1.Item(1, e.RowIndex).Value, DataGridView1.Item(2, e.RowIndex).Value, "", DataGridView1.Item(3, e.RowIndex).Value, DataGridView1.Item(4, e.RowIndex).Value)
             Me.Close()
         End If
