@@ -174,12 +174,13 @@ Partial Public Class FRM_BERECHNUNG
 
             ' Room 1 always recomputes its per-circuit length. Rooms 2 to 7 skip this when their
             ' circuit field reads "R".
-            KG_R1_HKL.Text = is_leer(KG_R1_HR.Text) / is_leer(KG_R1_HK.Text)
+            If CDbl(is_leer(KG_R1_HK.Text)) <> 0 Then KG_R1_HKL.Text = is_leer(KG_R1_HR.Text) / is_leer(KG_R1_HK.Text)
         Else
             ' Non-numeric input is wiped. Setting Text raises TextChanged again, but "" fails
             ' IsNumeric and setting "" a second time does not change the text, so the handler
             ' stops there.
             KG_R1_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
     End Sub
 
@@ -193,7 +194,7 @@ Partial Public Class FRM_BERECHNUNG
 
             ' When the circuit field holds "R", the per-circuit length keeps its previous value
             ' while the total above is still refreshed.
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R2_HK.Text)) <> 0 Then
                 KG_R2_HKL.Text = is_leer(KG_R2_HR.Text) / is_leer(KG_R2_HK.Text)
             End If
             ' This runs only when the circuit count is not zero, and it reads KG_R2_HKL, which may
@@ -205,6 +206,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             KG_R2_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
     End Sub
 
@@ -216,12 +218,13 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(KG_R3_HR.Text) = True Then
             Dim m = StrConv(KG_R3_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R3_HK.Text)) <> 0 Then
 
                 KG_R3_HKL.Text = is_leer(KG_R3_HR.Text) / is_leer(KG_R3_HK.Text)
             End If
         Else
             KG_R3_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
         End If
     End Sub
@@ -234,11 +237,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim m = StrConv(KG_R4_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R4_HK.Text)) <> 0 Then
                 KG_R4_HKL.Text = is_leer(KG_R4_HR.Text) / is_leer(KG_R4_HK.Text)
             End If
         Else
             KG_R4_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
         End If
     End Sub
@@ -251,11 +255,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim m = StrConv(KG_R5_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R5_HK.Text)) <> 0 Then
                 KG_R5_HKL.Text = is_leer(KG_R5_HR.Text) / is_leer(KG_R5_HK.Text)
             End If
         Else
             KG_R5_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
         End If
     End Sub
@@ -268,11 +273,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim m = StrConv(KG_R6_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R6_HK.Text)) <> 0 Then
                 KG_R6_HKL.Text = is_leer(KG_R6_HR.Text) / is_leer(KG_R6_HK.Text)
             End If
         Else
             KG_R6_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
         End If
     End Sub
@@ -285,11 +291,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim m = StrConv(KG_R7_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" Then
+            If m <> "R" AndAlso CDbl(is_leer(KG_R7_HK.Text)) <> 0 Then
                 KG_R7_HKL.Text = is_leer(KG_R7_HR.Text) / is_leer(KG_R7_HK.Text)
             End If
         Else
             KG_R7_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
         End If
     End Sub

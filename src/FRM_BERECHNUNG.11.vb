@@ -35,7 +35,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
 
             ' With amount 120 and factor 4, the quotient box shows 30.
-            KG_R8_HKL.Text = is_leer(KG_R8_HR.Text) / is_leer(KG_R8_HK.Text)
+            If CDbl(is_leer(KG_R8_HK.Text)) <> 0 Then KG_R8_HKL.Text = is_leer(KG_R8_HR.Text) / is_leer(KG_R8_HK.Text)
         Else
             ' Any amount that is not a number is cleared instead of being added, so it adds nothing
             ' when the total is recomputed. Clearing the box raises this handler again with empty text,
@@ -69,9 +69,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            KG_R9_HKL.Text = is_leer(KG_R9_HR.Text) / is_leer(KG_R9_HK.Text)
+            If CDbl(is_leer(KG_R9_HK.Text)) <> 0 Then KG_R9_HKL.Text = is_leer(KG_R9_HR.Text) / is_leer(KG_R9_HK.Text)
         Else
             KG_R9_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
+                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
+                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
+                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
 
     End Sub
@@ -94,9 +98,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            KG_R10_HKL.Text = is_leer(KG_R10_HR.Text) / is_leer(KG_R10_HK.Text)
+            If CDbl(is_leer(KG_R10_HK.Text)) <> 0 Then KG_R10_HKL.Text = is_leer(KG_R10_HR.Text) / is_leer(KG_R10_HK.Text)
         Else
             KG_R10_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
+                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
+                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
+                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
     End Sub
 
@@ -118,9 +126,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            KG_R11_HKL.Text = is_leer(KG_R11_HR.Text) / is_leer(KG_R11_HK.Text)
+            If CDbl(is_leer(KG_R11_HK.Text)) <> 0 Then KG_R11_HKL.Text = is_leer(KG_R11_HR.Text) / is_leer(KG_R11_HK.Text)
         Else
             KG_R11_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
+                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
+                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
+                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
 
     End Sub
@@ -143,9 +155,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            KG_R12_HKL.Text = is_leer(KG_R12_HR.Text) / is_leer(KG_R12_HK.Text)
+            If CDbl(is_leer(KG_R12_HK.Text)) <> 0 Then KG_R12_HKL.Text = is_leer(KG_R12_HR.Text) / is_leer(KG_R12_HK.Text)
         Else
             KG_R12_HR.Text = ""
+            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
+                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
+                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
+                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
         End If
 
     End Sub
@@ -162,9 +178,13 @@ Partial Public Class FRM_BERECHNUNG
 
             ' This row has no "R" check, so the quotient is computed whatever its factor box
             ' holds.
-            EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
+            If CDbl(is_leer(EG_R1_HK.Text)) <> 0 Then EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
         Else
             EG_R1_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
 
@@ -190,9 +210,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R2_HKL.Text = is_leer(EG_R2_HR.Text) / is_leer(EG_R2_HK.Text)
+            If CDbl(is_leer(EG_R2_HK.Text)) <> 0 Then EG_R2_HKL.Text = is_leer(EG_R2_HR.Text) / is_leer(EG_R2_HK.Text)
         Else
             EG_R2_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
     End Sub
 
@@ -211,9 +235,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R3_HKL.Text = is_leer(EG_R3_HR.Text) / is_leer(EG_R3_HK.Text)
+            If CDbl(is_leer(EG_R3_HK.Text)) <> 0 Then EG_R3_HKL.Text = is_leer(EG_R3_HR.Text) / is_leer(EG_R3_HK.Text)
         Else
             EG_R3_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -233,9 +261,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R4_HKL.Text = is_leer(EG_R4_HR.Text) / is_leer(EG_R4_HK.Text)
+            If CDbl(is_leer(EG_R4_HK.Text)) <> 0 Then EG_R4_HKL.Text = is_leer(EG_R4_HR.Text) / is_leer(EG_R4_HK.Text)
         Else
             EG_R4_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -255,9 +287,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R5_HKL.Text = is_leer(EG_R5_HR.Text) / is_leer(EG_R5_HK.Text)
+            If CDbl(is_leer(EG_R5_HK.Text)) <> 0 Then EG_R5_HKL.Text = is_leer(EG_R5_HR.Text) / is_leer(EG_R5_HK.Text)
         Else
             EG_R5_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -277,9 +313,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R6_HKL.Text = is_leer(EG_R6_HR.Text) / is_leer(EG_R6_HK.Text)
+            If CDbl(is_leer(EG_R6_HK.Text)) <> 0 Then EG_R6_HKL.Text = is_leer(EG_R6_HR.Text) / is_leer(EG_R6_HK.Text)
         Else
             EG_R6_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -300,9 +340,13 @@ Partial Public Class FRM_BERECHNUNG
                 Exit Sub
             End If
 
-            EG_R7_HKL.Text = is_leer(EG_R7_HR.Text) / is_leer(EG_R7_HK.Text)
+            If CDbl(is_leer(EG_R7_HK.Text)) <> 0 Then EG_R7_HKL.Text = is_leer(EG_R7_HR.Text) / is_leer(EG_R7_HK.Text)
         Else
             EG_R7_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
+                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
+                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
+                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class FRM_BERECHNUNG
             OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
             ' With "R", the per-circuit field is left as it stood; it is neither cleared nor
             ' recomputed.
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG1_R8_HK.Text)) <> 0 Then
                 ' The entry is divided by the circuit count, and the Double is written back as
                 ' text in the current culture. For example, 300 over 4 shows "75".
                 OG1_R8_HKL.Text = is_leer(OG1_R8_HR.Text) / is_leer(OG1_R8_HK.Text)
@@ -30,6 +30,7 @@ Partial Public Class FRM_BERECHNUNG
             ' call comes back here with an unchanged value, and the chain ends after that one
             ' extra pass.
             OG1_R8_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
@@ -40,11 +41,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG1_R9_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R9_HK.Text, VbStrConv.Uppercase)
             OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG1_R9_HK.Text)) <> 0 Then
                 OG1_R9_HKL.Text = is_leer(OG1_R9_HR.Text) / is_leer(OG1_R9_HK.Text)
             End If
         Else
             OG1_R9_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
@@ -52,11 +54,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG1_R10_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R10_HK.Text, VbStrConv.Uppercase)
             OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG1_R10_HK.Text)) <> 0 Then
                 OG1_R10_HKL.Text = is_leer(OG1_R10_HR.Text) / is_leer(OG1_R10_HK.Text)
             End If
         Else
             OG1_R10_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
 
         End If
     End Sub
@@ -65,11 +68,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG1_R11_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R11_HK.Text, VbStrConv.Uppercase)
             OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG1_R11_HK.Text)) <> 0 Then
                 OG1_R11_HKL.Text = is_leer(OG1_R11_HR.Text) / is_leer(OG1_R11_HK.Text)
             End If
         Else
             OG1_R11_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
@@ -77,11 +81,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG1_R12_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R12_HK.Text, VbStrConv.Uppercase)
             OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG1_R12_HK.Text)) <> 0 Then
                 OG1_R12_HKL.Text = is_leer(OG1_R12_HR.Text) / is_leer(OG1_R12_HK.Text)
             End If
         Else
             OG1_R12_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
 
 
         End If
@@ -92,10 +97,11 @@ Partial Public Class FRM_BERECHNUNG
             ' Builds the same twelve-room total as the first floor, but from the second-floor
             ' boxes into OG2_HR.
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)
+            If CDbl(is_leer(OG2_R1_HK.Text)) <> 0 Then OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)
         Else
             ' Clearing re-enters this handler once with empty text, and the chain ends there.
             OG2_R1_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -107,11 +113,12 @@ Partial Public Class FRM_BERECHNUNG
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
             ' The comparison uses the upper-cased copy, so the circuit box itself keeps whatever
             ' case was typed.
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R2_HK.Text)) <> 0 Then
                 OG2_R2_HKL.Text = is_leer(OG2_R2_HR.Text) / is_leer(OG2_R2_HK.Text)
             End If
         Else
             OG2_R2_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -119,11 +126,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG2_R3_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R3_HK.Text, VbStrConv.Uppercase)
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R3_HK.Text)) <> 0 Then
                 OG2_R3_HKL.Text = is_leer(OG2_R3_HR.Text) / is_leer(OG2_R3_HK.Text)
             End If
         Else
             OG2_R3_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -132,11 +140,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String = StrConv(OG2_R4_HK.Text, VbStrConv.Uppercase)
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
 
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R4_HK.Text)) <> 0 Then
                 OG2_R4_HKL.Text = is_leer(OG2_R4_HR.Text) / is_leer(OG2_R4_HK.Text)
             End If
         Else
             OG2_R4_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -145,11 +154,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String = StrConv(OG2_R5_HK.Text, VbStrConv.Uppercase)
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
 
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R5_HK.Text)) <> 0 Then
                 OG2_R5_HKL.Text = is_leer(OG2_R5_HR.Text) / is_leer(OG2_R5_HK.Text)
             End If
         Else
             OG2_R5_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -158,11 +168,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String = StrConv(OG2_R6_HK.Text, VbStrConv.Uppercase)
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
 
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R6_HK.Text)) <> 0 Then
                 OG2_R6_HKL.Text = is_leer(OG2_R6_HR.Text) / is_leer(OG2_R6_HK.Text)
             End If
         Else
             OG2_R6_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -171,11 +182,12 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String = StrConv(OG2_R7_HK.Text, VbStrConv.Uppercase)
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
 
-            If Not hk = "R" Then
+            If Not hk = "R" AndAlso CDbl(is_leer(OG2_R7_HK.Text)) <> 0 Then
                 OG2_R7_HKL.Text = is_leer(OG2_R7_HR.Text) / is_leer(OG2_R7_HK.Text)
             End If
         Else
             OG2_R7_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
 End Class

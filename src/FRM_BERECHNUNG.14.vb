@@ -21,7 +21,7 @@ Partial Public Class FRM_BERECHNUNG
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
             ' When the code is "R" the ratio box is left untouched, so it keeps whatever it showed
             ' before.
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(OG2_R8_HK.Text)) <> 0 Then
                 ' The division reads the code box's raw text, not strHK. Example: a value of 120
                 ' with a code of 40 shows 3. A quotient like 100 / 3 is shown at full Double
                 ' precision.
@@ -42,11 +42,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(OG2_R9_HK.Text, VbStrConv.Uppercase)
 
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(OG2_R9_HK.Text)) <> 0 Then
                 OG2_R9_HKL.Text = is_leer(OG2_R9_HR.Text) / is_leer(OG2_R9_HK.Text)
             End If
         Else
             OG2_R9_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     Private Sub OG2_R10_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R10_HR.TextChanged
@@ -56,11 +57,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(OG2_R10_HK.Text, VbStrConv.Uppercase)
 
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(OG2_R10_HK.Text)) <> 0 Then
                 OG2_R10_HKL.Text = is_leer(OG2_R10_HR.Text) / is_leer(OG2_R10_HK.Text)
             End If
         Else
             OG2_R10_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     Private Sub OG2_R11_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R11_HR.TextChanged
@@ -70,11 +72,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(OG2_R11_HK.Text, VbStrConv.Uppercase)
 
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(OG2_R11_HK.Text)) <> 0 Then
                 OG2_R11_HKL.Text = is_leer(OG2_R11_HR.Text) / is_leer(OG2_R11_HK.Text)
             End If
         Else
             OG2_R11_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     Private Sub OG2_R12_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R12_HR.TextChanged
@@ -84,11 +87,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(OG2_R12_HK.Text, VbStrConv.Uppercase)
 
             OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(OG2_R12_HK.Text)) <> 0 Then
                 OG2_R12_HKL.Text = is_leer(OG2_R12_HR.Text) / is_leer(OG2_R12_HK.Text)
             End If
         Else
             OG2_R12_HR.Text = ""
+            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
         End If
     End Sub
     ''' <summary>
@@ -100,11 +104,12 @@ Partial Public Class FRM_BERECHNUNG
             ' As on the upper floor, all twelve attic boxes are summed on every numeric change, so
             ' the total never depends on edit order.
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            DG_R1_HKL.Text = is_leer(DG_R1_HR.Text) / is_leer(DG_R1_HK.Text)
+            If CDbl(is_leer(DG_R1_HK.Text)) <> 0 Then DG_R1_HKL.Text = is_leer(DG_R1_HR.Text) / is_leer(DG_R1_HK.Text)
         Else
             ' The same clearing rule applies here. An emptied or non-numeric room 1 box leaves
-            ' DG_HR and DG_R1_HKL as they were.
+            ' DG_R1_HKL as it was, and DG_HR is rebuilt without it.
             DG_R1_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     ''' <summary>
@@ -117,11 +122,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R2_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R2_HK.Text)) <> 0 Then
                 DG_R2_HKL.Text = is_leer(DG_R2_HR.Text) / is_leer(DG_R2_HK.Text)
             End If
         Else
             DG_R2_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     Private Sub DG_R3_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R3_HR.TextChanged
@@ -131,11 +137,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R3_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R3_HK.Text)) <> 0 Then
                 DG_R3_HKL.Text = is_leer(DG_R3_HR.Text) / is_leer(DG_R3_HK.Text)
             End If
         Else
             DG_R3_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     Private Sub DG_R4_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R4_HR.TextChanged
@@ -145,11 +152,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R4_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R4_HK.Text)) <> 0 Then
                 DG_R4_HKL.Text = is_leer(DG_R4_HR.Text) / is_leer(DG_R4_HK.Text)
             End If
         Else
             DG_R4_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     Private Sub DG_R5_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R5_HR.TextChanged
@@ -159,11 +167,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R5_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R5_HK.Text)) <> 0 Then
                 DG_R5_HKL.Text = is_leer(DG_R5_HR.Text) / is_leer(DG_R5_HK.Text)
             End If
         Else
             DG_R5_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     Private Sub DG_R6_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R6_HR.TextChanged
@@ -173,11 +182,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R6_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R6_HK.Text)) <> 0 Then
                 DG_R6_HKL.Text = is_leer(DG_R6_HR.Text) / is_leer(DG_R6_HK.Text)
             End If
         Else
             DG_R6_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
     Private Sub DG_R7_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R7_HR.TextChanged
@@ -187,11 +197,12 @@ Partial Public Class FRM_BERECHNUNG
             strHK = StrConv(DG_R7_HK.Text, VbStrConv.Uppercase)
 
             DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
-            If strHK <> "R" Then
+            If strHK <> "R" AndAlso CDbl(is_leer(DG_R7_HK.Text)) <> 0 Then
                 DG_R7_HKL.Text = is_leer(DG_R7_HR.Text) / is_leer(DG_R7_HK.Text)
             End If
         Else
             DG_R7_HR.Text = ""
+            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
         End If
     End Sub
 

@@ -21,6 +21,10 @@ Partial Public Class FRM_BERECHNUNG
                 DG_R8_HKL.Text = Is_leer(DG_R8_HR.Text) / Is_leer(DG_R8_HK.Text)
             End If
         Else : DG_R8_HR.Text = ""
+            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
+            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
+            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
+            CDbl(Is_leer(DG_R12_HR.Text))
         End If
     End Sub
 
@@ -35,6 +39,10 @@ Partial Public Class FRM_BERECHNUNG
                 DG_R9_HKL.Text = Is_leer(DG_R9_HR.Text) / Is_leer(DG_R9_HK.Text)
             End If
         Else : DG_R9_HR.Text = ""
+            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
+            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
+            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
+            CDbl(Is_leer(DG_R12_HR.Text))
         End If
     End Sub
 
@@ -49,6 +57,10 @@ Partial Public Class FRM_BERECHNUNG
                 DG_R10_HKL.Text = Is_leer(DG_R10_HR.Text) / Is_leer(DG_R10_HK.Text)
             End If
         Else : DG_R10_HR.Text = ""
+            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
+            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
+            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
+            CDbl(Is_leer(DG_R12_HR.Text))
         End If
     End Sub
 
@@ -63,6 +75,10 @@ Partial Public Class FRM_BERECHNUNG
                 DG_R11_HKL.Text = Is_leer(DG_R11_HR.Text) / Is_leer(DG_R11_HK.Text)
             End If
         Else : DG_R11_HR.Text = ""
+            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
+            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
+            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
+            CDbl(Is_leer(DG_R12_HR.Text))
         End If
     End Sub
 
@@ -77,6 +93,10 @@ Partial Public Class FRM_BERECHNUNG
                 DG_R12_HKL.Text = Is_leer(DG_R12_HR.Text) / Is_leer(DG_R12_HK.Text)
             End If
         Else : DG_R12_HR.Text = ""
+            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
+            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
+            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
+            CDbl(Is_leer(DG_R12_HR.Text))
         End If
     End Sub
 

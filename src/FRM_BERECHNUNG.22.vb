@@ -67,8 +67,8 @@ Partial Public Class FRM_BERECHNUNG
                 'HVAC HK1 HK2 HK3
                 getTextboxByString(forHKL).Text = is_leer(getTextboxByString(forHR).Text) / is_leer(getTextboxByString(forHK).Text)
                 getTextboxByString(forHKENDE).Text = Aufrunden(CDbl(is_leer(getTextboxByString(for1).Text)) + CDbl(is_leer(getTextboxByString(for2).Text)) + CDbl(is_leer(getTextboxByString(for3).Text)) + CDbl(is_leer(getTextboxByString(for4).Text)) + CDbl(is_leer(getTextboxByString(for5).Text)) + CDbl(is_leer(getTextboxByString(for6).Text)) + CDbl(is_leer(getTextboxByString(for7).Text)) + CDbl(is_leer(getTextboxByString(for8).Text)) + CDbl(is_leer(getTextboxByString(for9).Text)) + CDbl(is_leer(getTextboxByString(for10).Text)) + CDbl(is_leer(getTextboxByString(for11).Text)) + CDbl(is_leer(getTextboxByString(for12).Text)))
-                ' A quotient whose text is not numeric resets both fields to 0.
-                If IsNumeric(getTextboxByString(forHKL).Text) = False Then
+                ' A circuit count of 0 gives no usable quotient, so both fields are reset to 0.
+                If CDbl(is_leer(getTextboxByString(forHK).Text)) = 0 Then
                     getTextboxByString(forHKL).Text = 0
                     getTextboxByString(forHR).Text = 0
                 End If
@@ -93,8 +93,9 @@ Partial Public Class FRM_BERECHNUNG
                 ' floor total.
                 getTextboxByString(forHKENDE).Text = Aufrunden(CDbl(is_leer(getTextboxByString(for1).Text)) + CDbl(is_leer(getTextboxByString(for2).Text)) + CDbl(is_leer(getTextboxByString(for3).Text)) + CDbl(is_leer(getTextboxByString(for4).Text)) + CDbl(is_leer(getTextboxByString(for5).Text)) + CDbl(is_leer(getTextboxByString(for6).Text)) + CDbl(is_leer(getTextboxByString(for7).Text)) + CDbl(is_leer(getTextboxByString(for8).Text)) + CDbl(is_leer(getTextboxByString(for9).Text)) + CDbl(is_leer(getTextboxByString(for10).Text)) + CDbl(is_leer(getTextboxByString(for11).Text)) + CDbl(is_leer(getTextboxByString(for12).Text)) - CDbl(is_leer(getTextboxByString(forHK).Text)))
             Else
-                ' Any other text is discarded and the floor total is not recomputed.
+                ' Any other text is discarded and the floor total is rebuilt without it.
                 getTextboxByString(forHK).Text = ""
+                getTextboxByString(forHKENDE).Text = Aufrunden(CDbl(is_leer(getTextboxByString(for1).Text)) + CDbl(is_leer(getTextboxByString(for2).Text)) + CDbl(is_leer(getTextboxByString(for3).Text)) + CDbl(is_leer(getTextboxByString(for4).Text)) + CDbl(is_leer(getTextboxByString(for5).Text)) + CDbl(is_leer(getTextboxByString(for6).Text)) + CDbl(is_leer(getTextboxByString(for7).Text)) + CDbl(is_leer(getTextboxByString(for8).Text)) + CDbl(is_leer(getTextboxByString(for9).Text)) + CDbl(is_leer(getTextboxByString(for10).Text)) + CDbl(is_leer(getTextboxByString(for11).Text)) + CDbl(is_leer(getTextboxByString(for12).Text)))
             End If
 
         End If

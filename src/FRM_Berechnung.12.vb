@@ -34,7 +34,7 @@ Partial Public Class FRM_BERECHNUNG
             If HKMenge = "R" Then
             Else
                 ' Length per circuit, for example a length of 120 over 2 circuits shows 60.
-                EG_R8_HKL.Text = is_leer(EG_R8_HR.Text) / is_leer(EG_R8_HK.Text)
+                If CDbl(is_leer(EG_R8_HK.Text)) <> 0 Then EG_R8_HKL.Text = is_leer(EG_R8_HR.Text) / is_leer(EG_R8_HK.Text)
             End If
 
         Else
@@ -66,10 +66,16 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                EG_R9_HKL.Text = is_leer(EG_R9_HR.Text) / is_leer(EG_R9_HK.Text)
+                If CDbl(is_leer(EG_R9_HK.Text)) <> 0 Then EG_R9_HKL.Text = is_leer(EG_R9_HR.Text) / is_leer(EG_R9_HK.Text)
             End If
         Else
             EG_R9_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
+                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
+                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
+                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
+                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
+                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -89,10 +95,16 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                EG_R10_HKL.Text = is_leer(EG_R10_HR.Text) / is_leer(EG_R10_HK.Text)
+                If CDbl(is_leer(EG_R10_HK.Text)) <> 0 Then EG_R10_HKL.Text = is_leer(EG_R10_HR.Text) / is_leer(EG_R10_HK.Text)
             End If
         Else
             EG_R10_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
+                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
+                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
+                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
+                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
+                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -112,10 +124,16 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                EG_R11_HKL.Text = is_leer(EG_R11_HR.Text) / is_leer(EG_R11_HK.Text)
+                If CDbl(is_leer(EG_R11_HK.Text)) <> 0 Then EG_R11_HKL.Text = is_leer(EG_R11_HR.Text) / is_leer(EG_R11_HK.Text)
             End If
         Else
             EG_R11_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
+                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
+                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
+                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
+                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
+                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -135,10 +153,16 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                EG_R12_HKL.Text = is_leer(EG_R12_HR.Text) / is_leer(EG_R12_HK.Text)
+                If CDbl(is_leer(EG_R12_HK.Text)) <> 0 Then EG_R12_HKL.Text = is_leer(EG_R12_HR.Text) / is_leer(EG_R12_HK.Text)
             End If
         Else
             EG_R12_HR.Text = ""
+            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
+                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
+                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
+                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
+                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
+                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
         End If
 
     End Sub
@@ -162,11 +186,17 @@ Partial Public Class FRM_BERECHNUNG
 
             ' Unlike the other rooms' handlers, this one has no "R" check, so the length per
             ' circuit is always computed from OG1_R1_HK, whatever that box holds.
-            OG1_R1_HKL.Text = is_leer(OG1_R1_HR.Text) / is_leer(OG1_R1_HK.Text)
+            If CDbl(is_leer(OG1_R1_HK.Text)) <> 0 Then OG1_R1_HKL.Text = is_leer(OG1_R1_HR.Text) / is_leer(OG1_R1_HK.Text)
 
 
         Else
             OG1_R1_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
@@ -188,11 +218,17 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R2_HKL.Text = is_leer(OG1_R2_HR.Text) / is_leer(OG1_R2_HK.Text)
+                If CDbl(is_leer(OG1_R2_HK.Text)) <> 0 Then OG1_R2_HKL.Text = is_leer(OG1_R2_HR.Text) / is_leer(OG1_R2_HK.Text)
             End If
 
         Else
             OG1_R2_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
 
     End Sub
@@ -212,10 +248,16 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R3_HKL.Text = is_leer(OG1_R3_HR.Text) / is_leer(OG1_R3_HK.Text)
+                If CDbl(is_leer(OG1_R3_HK.Text)) <> 0 Then OG1_R3_HKL.Text = is_leer(OG1_R3_HR.Text) / is_leer(OG1_R3_HK.Text)
             End If
         Else
             OG1_R3_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
@@ -233,11 +275,17 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R4_HKL.Text = is_leer(OG1_R4_HR.Text) / is_leer(OG1_R4_HK.Text)
+                If CDbl(is_leer(OG1_R4_HK.Text)) <> 0 Then OG1_R4_HKL.Text = is_leer(OG1_R4_HR.Text) / is_leer(OG1_R4_HK.Text)
             End If
 
         Else
             OG1_R4_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
 
     End Sub
@@ -256,11 +304,17 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R5_HKL.Text = is_leer(OG1_R5_HR.Text) / is_leer(OG1_R5_HK.Text)
+                If CDbl(is_leer(OG1_R5_HK.Text)) <> 0 Then OG1_R5_HKL.Text = is_leer(OG1_R5_HR.Text) / is_leer(OG1_R5_HK.Text)
             End If
 
         Else
             OG1_R5_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
 
     End Sub
@@ -279,11 +333,17 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R6_HKL.Text = is_leer(OG1_R6_HR.Text) / is_leer(OG1_R6_HK.Text)
+                If CDbl(is_leer(OG1_R6_HK.Text)) <> 0 Then OG1_R6_HKL.Text = is_leer(OG1_R6_HR.Text) / is_leer(OG1_R6_HK.Text)
             End If
 
         Else
             OG1_R6_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
 
     End Sub
@@ -302,11 +362,17 @@ Partial Public Class FRM_BERECHNUNG
 
             If HKMenge = "R" Then
             Else
-                OG1_R7_HKL.Text = is_leer(OG1_R7_HR.Text) / is_leer(OG1_R7_HK.Text)
+                If CDbl(is_leer(OG1_R7_HK.Text)) <> 0 Then OG1_R7_HKL.Text = is_leer(OG1_R7_HR.Text) / is_leer(OG1_R7_HK.Text)
             End If
 
         Else
             OG1_R7_HR.Text = ""
+            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
+                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
+                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
+                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
+                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
+                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
         End If
     End Sub
 
