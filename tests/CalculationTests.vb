@@ -78,7 +78,28 @@ Public Class CalculationTests
                          ' Room 1 gives up the pipe of 12 m² at its own 100 mm (117 m) and takes
                          ' it at the edge zone's 150 mm (77 m); the edge zone itself drops out.
                          AssertFields(main, "KG_R1_HR=154 KG_R2_QM=0 KG_R2_HR=0 KG_R2_HKL=0 KG_HK=2")
-                         Assert.Contains("Randzone", main.KG_MEMO.Text)
+                         Assert.EndsWith("mit 12 qm sind zusätzlich -40 m Heizrohr berechnet.", main.KG_MEMO.Text)
+                         ' Changing room 1 recalculates its edge zone from the edge zone's own pipe.
+                         main.KG_R1_L.Text = "6"
+                         AssertFields(main, "KG_R1_HR=193 KG_R2_HR=0 KG_HK=2")
+                         Assert.EndsWith("mit 12 qm sind zusätzlich -40 m Heizrohr berechnet.", main.KG_MEMO.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClearedRoomsLeaveTheFloorTotalsAndNoCircuitsLeaveNoEndlessLength()
+        UiThread.Run(Sub()
+                         Dim main = UiThread.StartMain("TRUE", "DE_GC")
+                         main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
+                         EnterRoom(main, "KG", 1, "5", "4", "100 mm")
+                         EnterRoom(main, "KG", 2, "4", "3", "150 mm")
+                         EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
+                         main.KG_R3_HR.Text = ""
+                         main.KG_R3_HK.Text = ""
+                         AssertFields(main, "KG_HR=271 KG_HK=3")
+                         main.KG_R1_HK.Text = "0"
+                         main.KG_R2_HK.Text = "0"
+                         AssertFields(main, "KG_R1_HKL= KG_R2_HKL=0 KG_R2_HR=0")
                      End Sub)
     End Sub
 

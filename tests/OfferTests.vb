@@ -128,6 +128,9 @@ Public Class OfferTests
                          search.SEARCHTEXT.Text = "ROHR"
                          Dim names = search.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).ToArray()
                          Assert.Equal({"Heizrohr PE-RT 16x2 mm", "Heizrohr PE-RT 14x2 mm Trockenbau", "Schutzrohr 20 mm", "Rohrschere bis 32 mm", "Abrollvorrichtung Heizrohr"}, names)
+                         ' An unclosed [ matches nothing.
+                         search.SEARCHTEXT.Text = "["
+                         Assert.Equal(0, search.DataGridView1.Rows.Count)
                          search.SEARCHTEXT.Text = ""
                          search.SEARCHTEXT.Text = "schere"
                          search.BTN_SEARCH.PerformClick()

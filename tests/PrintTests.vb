@@ -24,6 +24,9 @@ Public Class PrintTests
                          Assert.Equal(5, PrintedPages(list))
                          Assert.Equal(5, Member(list, "maxPageNr"))
                          Assert.Equal(1, Member(list, "pageNr"))
+                         ' 20 rows fill exactly one material page.
+                         list.DataGridView1.Rows.RemoveAt(0)
+                         Assert.Equal(4, PrintedPages(list))
                      End Sub)
     End Sub
 
