@@ -100,7 +100,7 @@ Partial Public Class FRM_BERECHNUNG
         End If
     End Sub
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRM_BERECHNUNG_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Without a confirmed serial, only the language chooser is shown and the quote button is
         ' disabled. Everything below, including the system list, is skipped, so INPUT_SYSTEM stays
@@ -247,7 +247,7 @@ Partial Public Class FRM_BERECHNUNG
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles BTN_ANGEBOT.Click
+    Private Sub BTN_ANGEBOT_Click(sender As System.Object, e As System.EventArgs) Handles BTN_ANGEBOT.Click
 
 
         ' Without a file name the calculation is still saved under "0". The material list is not

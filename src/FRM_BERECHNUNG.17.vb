@@ -103,7 +103,7 @@ Partial Public Class FRM_BERECHNUNG
     ''' <summary>
     ''' Despite its name, this handler is wired to BTN_SPEICHERN.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_SPEICHERN.Click
+    Private Sub BTN_SPEICHERN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_SPEICHERN.Click
         save_calc("0")
     End Sub
 End Class

@@ -30,7 +30,7 @@ Partial Public Class FRM_BERECHNUNG
     ''' by an absolute XPath below /GALRAFEN-BERECHNUNG, so renaming an element in the file format means
     ''' changing the matching path here as well.
     ''' </summary>
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_LADEN.Click
+    Private Sub BTN_LADEN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_LADEN.Click
 
         ' Holds the full path from the dialog. Every read below receives this same path, so all
         ' values come from the one file the user picked.

@@ -238,7 +238,7 @@ Partial Public Class FRM_BERECHNUNG
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles BTN_SETTINGS.Click
+    Private Sub BTN_SETTINGS_Click(sender As Object, e As EventArgs) Handles BTN_SETTINGS.Click
         My.Forms.FRM_LANG_CHOOSER.Show()
     End Sub
     Private Sub Button1_Click_2(sender As Object, e As EventArgs)
@@ -620,7 +620,7 @@ Partial Public Class FRM_BERECHNUNG
     ''' <summary>
     ''' InputBox returns an empty string on Cancel, and then nothing is stored or inserted.
     ''' </summary>
-    Private Sub Button1_Click_3(sender As Object, e As EventArgs) Handles BTN_BEARBEITER.Click
+    Private Sub BTN_BEARBEITER_Click(sender As Object, e As EventArgs) Handles BTN_BEARBEITER.Click
         Dim eingabe As String = InputBox(read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_LABEL']", Translationfile, My.Settings.LANGUAGE), read_xml("/TRANSLATION/BERECHNUNG/DIALOG[NAME='INPUT_USER_STANDARD']", Translationfile, My.Settings.LANGUAGE))
         If eingabe = "" Then Exit Sub
         My.Settings.BEARBEITER = eingabe
