@@ -21,7 +21,7 @@ Public Class FRM_LANG_CHOOSER
     ''' LANGUAGE and FIRSTSTART are set before the check, so they change even when the serial is
     ''' rejected.
     ''' </summary>
-    Private Sub L_DEUTSCH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_DE.Click
+    Private Sub BTN_DE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_DE.Click
 
         My.Settings.LANGUAGE = "DE"
         My.Settings.FIRSTSTART = "FALSE"
@@ -30,7 +30,7 @@ Public Class FRM_LANG_CHOOSER
         checkserial()
     End Sub
 
-    Private Sub BTN_ENGLISH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_EN.Click
+    Private Sub BTN_EN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_EN.Click
         My.Settings.LANGUAGE = "EN"
         My.Settings.FIRSTSTART = "FALSE"
         langselection.Image = My.Resources.EN
@@ -38,7 +38,7 @@ Public Class FRM_LANG_CHOOSER
         checkserial()
     End Sub
 
-    Private Sub LANG_CHOSER_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_LANG_CHOOSER_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         Me.Text = Me.Text & " " & check_version()
         ' The save button appears only after checkserial succeeds.
@@ -62,7 +62,7 @@ Public Class FRM_LANG_CHOOSER
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BTN_HU.Click
+    Private Sub BTN_HU_Click(sender As Object, e As EventArgs) Handles BTN_HU.Click
         My.Settings.LANGUAGE = "HU"
         My.Settings.FIRSTSTART = "FALSE"
         langselection.Image = My.Resources.HU
@@ -70,7 +70,7 @@ Public Class FRM_LANG_CHOOSER
         checkserial()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BTN_IT.Click
+    Private Sub BTN_IT_Click(sender As Object, e As EventArgs) Handles BTN_IT.Click
         My.Settings.LANGUAGE = "IT"
         My.Settings.FIRSTSTART = "FALSE"
         langselection.Image = My.Resources.IT
@@ -79,7 +79,7 @@ Public Class FRM_LANG_CHOOSER
         checkserial()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles BTN_SL.Click
+    Private Sub BTN_SL_Click(sender As Object, e As EventArgs) Handles BTN_SL.Click
         My.Settings.LANGUAGE = "SL"
         My.Settings.FIRSTSTART = "FALSE"
         langselection.Image = My.Resources.SL
@@ -192,7 +192,7 @@ Ende:
     ''' Settings must be saved before Restart so the new process reads them. The user name is stored
     ''' only here.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles BTN_SAVE.Click
+    Private Sub BTN_SAVE_Click(sender As Object, e As EventArgs) Handles BTN_SAVE.Click
         MsgBox("Software will restart now...", MsgBoxStyle.Information, "Restart")
         My.Settings.SERIALOK = "TRUE"
         My.Settings.FIRSTSTART = "FALSE"
