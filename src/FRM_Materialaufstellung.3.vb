@@ -158,7 +158,7 @@ Partial Public Class FRM_Materialaufstellung
         e.HasMorePages = pageNr <= maxPageNr
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BTN_SEITENANSICHT.Click
+    Private Sub BTN_SEITENANSICHT_Click(sender As Object, e As EventArgs) Handles BTN_SEITENANSICHT.Click
         createprintpage()
         PrintDialog1.AllowSomePages = True
         PrintDialog1.AllowSelection = True

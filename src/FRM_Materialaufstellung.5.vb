@@ -292,7 +292,7 @@ Partial Public Class FRM_Materialaufstellung
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_DRUCK.Click
+    Private Sub BTN_DRUCK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_DRUCK.Click
         ' The print file and page count are rebuilt before the dialog, so each print uses the
         ' current grid.
         createprintpage()

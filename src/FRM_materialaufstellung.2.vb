@@ -6,7 +6,7 @@ Imports System.Drawing.Drawing2D
 Partial Public Class FRM_Materialaufstellung
     Inherits System.Windows.Forms.Form
 
-    Private Sub Materialaufstelklung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_Materialaufstellung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim NAV As XPathNodeIterator
         Dim XMLDOC As XPathDocument
         XMLDOC = New XPathDocument(XML_PRICE)
