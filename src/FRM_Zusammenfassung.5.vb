@@ -6,7 +6,7 @@ Partial Public Class FRM_Zusammenfassung
     ''' same name here. Values are copied as text without parsing, so an empty source field stays
     ''' empty. A non-numeric value reaches the calc routines unchanged.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRM_Zusammenfassung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         '' laden der Werte aus KG in KG Spalte
@@ -382,18 +382,13 @@ Partial Public Class FRM_Zusammenfassung
 
 
     ''' <summary>
-    ''' The five Multiset fields share calc_multiset. The DG field reaches it through the handler
-    ''' named OG_Multiset_TextChanged.
+    ''' The five Multiset fields share calc_multiset.
     ''' </summary>
     Private Sub KG_Multiset_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_Multiset.TextChanged
         calc_multiset()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to DG_Multiset, so it is the one that reacts to
-    ''' changes in the attic column.
-    ''' </summary>
-    Private Sub OG_Multiset_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DG_Multiset.TextChanged
+    Private Sub DG_Multiset_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DG_Multiset.TextChanged
         calc_multiset()
     End Sub
 

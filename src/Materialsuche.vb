@@ -45,7 +45,7 @@ Public Class Materialsuche
             Loop
     End Function
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles BTN_SEARCH.Click
+    Private Sub BTN_SEARCH_Click(sender As System.Object, e As System.EventArgs) Handles BTN_SEARCH.Click
         load_mat(SEARCHTEXT.Text)
     End Sub
     ''' <summary>
