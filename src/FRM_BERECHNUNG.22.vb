@@ -5,17 +5,13 @@ Partial Public Class FRM_BERECHNUNG
 
 
     Public Function getTextboxByString(name As String) As TextBox
-        Dim box As New TextBox
         ' Searches nested containers too; throws if no control has the name or the first match is
         ' another type.
-        box = CType(Me.Controls.Find(name, True)(0), TextBox)
-        Return box
+        Return CType(Me.Controls.Find(name, True)(0), TextBox)
     End Function
 
     Public Function getcomboboxByString(name As String) As ComboBox
-        Dim box As New ComboBox
-        box = CType(Me.Controls.Find(name, True)(0), ComboBox)
-        Return box
+        Return CType(Me.Controls.Find(name, True)(0), ComboBox)
     End Function
 
     Function HK_Change(RAUM As String, ETAGE As String)
