@@ -189,12 +189,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(KG_R2_HR.Text) = True Then
             ' The circuit field is upper-cased first, so "r" and "R" both count as the marker in
             ' the test below.
-            Dim m = StrConv(KG_R2_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R2_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
             ' When the circuit field holds "R", the per-circuit length keeps its previous value
             ' while the total above is still refreshed.
-            If m <> "R" AndAlso CDbl(is_leer(KG_R2_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R2_HK.Text)) <> 0 Then
                 KG_R2_HKL.Text = is_leer(KG_R2_HR.Text) / is_leer(KG_R2_HK.Text)
             End If
             ' This runs only when the circuit count is not zero, and it reads KG_R2_HKL, which may
@@ -216,9 +216,9 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub KG_R3_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R3_HR.TextChanged
         If IsNumeric(KG_R3_HR.Text) = True Then
-            Dim m = StrConv(KG_R3_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R3_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
-            If m <> "R" AndAlso CDbl(is_leer(KG_R3_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R3_HK.Text)) <> 0 Then
 
                 KG_R3_HKL.Text = is_leer(KG_R3_HR.Text) / is_leer(KG_R3_HK.Text)
             End If
@@ -234,10 +234,10 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub KG_R4_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R4_HR.TextChanged
         If IsNumeric(KG_R4_HR.Text) = True Then
-            Dim m = StrConv(KG_R4_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R4_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" AndAlso CDbl(is_leer(KG_R4_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R4_HK.Text)) <> 0 Then
                 KG_R4_HKL.Text = is_leer(KG_R4_HR.Text) / is_leer(KG_R4_HK.Text)
             End If
         Else
@@ -252,10 +252,10 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub KG_R5_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R5_HR.TextChanged
         If IsNumeric(KG_R5_HR.Text) = True Then
-            Dim m = StrConv(KG_R5_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R5_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" AndAlso CDbl(is_leer(KG_R5_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R5_HK.Text)) <> 0 Then
                 KG_R5_HKL.Text = is_leer(KG_R5_HR.Text) / is_leer(KG_R5_HK.Text)
             End If
         Else
@@ -270,10 +270,10 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub KG_R6_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R6_HR.TextChanged
         If IsNumeric(KG_R6_HR.Text) = True Then
-            Dim m = StrConv(KG_R6_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R6_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" AndAlso CDbl(is_leer(KG_R6_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R6_HK.Text)) <> 0 Then
                 KG_R6_HKL.Text = is_leer(KG_R6_HR.Text) / is_leer(KG_R6_HK.Text)
             End If
         Else
@@ -288,10 +288,10 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub KG_R7_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R7_HR.TextChanged
         If IsNumeric(KG_R7_HR.Text) = True Then
-            Dim m = StrConv(KG_R7_HK.Text, VbStrConv.Uppercase)
+            Dim hk = StrConv(KG_R7_HK.Text, VbStrConv.Uppercase)
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If m <> "R" AndAlso CDbl(is_leer(KG_R7_HK.Text)) <> 0 Then
+            If hk <> "R" AndAlso CDbl(is_leer(KG_R7_HK.Text)) <> 0 Then
                 KG_R7_HKL.Text = is_leer(KG_R7_HR.Text) / is_leer(KG_R7_HK.Text)
             End If
         Else

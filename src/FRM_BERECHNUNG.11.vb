@@ -14,9 +14,9 @@ Partial Public Class FRM_BERECHNUNG
         ' CDbl calls below.
         If IsNumeric(KG_R8_HR.Text) Then
 
-            Dim proov As String
+            Dim hk As String
             ' Upper-casing the factor makes "r" skip the division just as "R" does.
-            proov = StrConv(KG_R8_HK.Text, VbStrConv.Uppercase)
+            hk = StrConv(KG_R8_HK.Text, VbStrConv.Uppercase)
 
             ' All twelve rows are added again on every change rather than adjusting the old total,
             ' so the total stays correct whichever row is edited. With amounts 100 and 20 and the
@@ -30,7 +30,7 @@ Partial Public Class FRM_BERECHNUNG
             ' The total is recomputed before this check, so a row marked "R" still counts toward
             ' the group total. Only its quotient is skipped, and whatever that row's quotient box
             ' showed before stays as it is.
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -57,15 +57,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R9_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R9_HR.TextChanged
         If IsNumeric(KG_R9_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(KG_R9_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(KG_R9_HK.Text, VbStrConv.Uppercase)
 
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
                   CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
                   CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
                   CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -86,15 +86,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R10_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R10_HR.TextChanged
         If IsNumeric(KG_R10_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(KG_R10_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(KG_R10_HK.Text, VbStrConv.Uppercase)
 
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
                   CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
                   CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
                   CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -114,15 +114,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R11_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R11_HR.TextChanged
         If IsNumeric(KG_R11_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(KG_R11_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(KG_R11_HK.Text, VbStrConv.Uppercase)
 
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
                   CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
                   CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
                   CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -143,15 +143,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R12_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R12_HR.TextChanged
         If IsNumeric(KG_R12_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(KG_R12_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(KG_R12_HK.Text, VbStrConv.Uppercase)
 
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
                   CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
                   CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
                   CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -196,8 +196,8 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R2_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R2_HR.TextChanged
         If IsNumeric(EG_R2_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R2_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R2_HK.Text, VbStrConv.Uppercase)
 
             ' The total is computed before the "R" check here as well, so a marked row still adds
             ' to the second group's total.
@@ -206,7 +206,7 @@ Partial Public Class FRM_BERECHNUNG
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -223,15 +223,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R3_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R3_HR.TextChanged
         If IsNumeric(EG_R3_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R3_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R3_HK.Text, VbStrConv.Uppercase)
 
             EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
                   CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -249,15 +249,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R4_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R4_HR.TextChanged
         If IsNumeric(EG_R4_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R4_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R4_HK.Text, VbStrConv.Uppercase)
 
             EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
                   CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -275,15 +275,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R5_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R5_HR.TextChanged
         If IsNumeric(EG_R5_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R5_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R5_HK.Text, VbStrConv.Uppercase)
 
             EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
                   CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -301,15 +301,15 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R6_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R6_HR.TextChanged
         If IsNumeric(EG_R6_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R6_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R6_HK.Text, VbStrConv.Uppercase)
 
             EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
                   CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 
@@ -327,8 +327,8 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub EG_R7_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R7_HR.TextChanged
         If IsNumeric(EG_R7_HR.Text) Then
 
-            Dim proov As String
-            proov = StrConv(EG_R7_HK.Text, VbStrConv.Uppercase)
+            Dim hk As String
+            hk = StrConv(EG_R7_HK.Text, VbStrConv.Uppercase)
 
 
             EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
@@ -336,7 +336,7 @@ Partial Public Class FRM_BERECHNUNG
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            If proov = "R" Then
+            If hk = "R" Then
                 Exit Sub
             End If
 

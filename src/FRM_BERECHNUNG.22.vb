@@ -55,7 +55,7 @@ Partial Public Class FRM_BERECHNUNG
             getTextboxByString(forHKENDE).Text = Aufrunden(CDbl(is_leer(getTextboxByString(for1).Text)) + CDbl(is_leer(getTextboxByString(for2).Text)) + CDbl(is_leer(getTextboxByString(for3).Text)) + CDbl(is_leer(getTextboxByString(for4).Text)) + CDbl(is_leer(getTextboxByString(for5).Text)) + CDbl(is_leer(getTextboxByString(for6).Text)) + CDbl(is_leer(getTextboxByString(for7).Text)) + CDbl(is_leer(getTextboxByString(for8).Text)) + CDbl(is_leer(getTextboxByString(for9).Text)) + CDbl(is_leer(getTextboxByString(for10).Text)) + CDbl(is_leer(getTextboxByString(for11).Text)) + CDbl(is_leer(getTextboxByString(for12).Text)) - CDbl(is_leer(getTextboxByString(forHK).Text)))
         Else
             ' Uppercased so "r" also marks an edge zone.
-            Dim VAX As String = StrConv(getTextboxByString(forHK).Text, VbStrConv.Uppercase)
+            Dim hk As String = StrConv(getTextboxByString(forHK).Text, VbStrConv.Uppercase)
             ' Circuit length is pipe length over circuit count, e.g. 120 m over 3 circuits gives
             ' 40.
             If IsNumeric(getTextboxByString(forHK).Text) Then
@@ -69,7 +69,7 @@ Partial Public Class FRM_BERECHNUNG
                     getTextboxByString(forHR).Text = 0
                 End If
 
-            ElseIf VAX = "R" Then
+            ElseIf hk = "R" Then
 
                 'HVAC WEITERE HK
                 getTextboxByString(forHR).Text = CDbl(is_leer(getTextboxByString(forHR).Text)) - HEIZROHR(getcomboboxByString(forVARand1).Text, getTextboxByString(forqm).Text)
