@@ -172,8 +172,8 @@ Partial Public Class FRM_BERECHNUNG
 
             KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
 
-            ' Room 1 always recomputes its per-circuit length. Rooms 2 to 7 skip this when their
-            ' circuit field reads "R".
+            ' Room 1 recomputes its per-circuit length whenever its circuit count is not 0. Rooms 2
+            ' to 7 also skip this when their circuit field reads "R".
             If CDbl(is_leer(KG_R1_HK.Text)) <> 0 Then KG_R1_HKL.Text = is_leer(KG_R1_HR.Text) / is_leer(KG_R1_HK.Text)
         Else
             ' Non-numeric input is wiped. Setting Text raises TextChanged again, but "" fails

@@ -176,8 +176,8 @@ Partial Public Class FRM_BERECHNUNG
                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
                   CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
 
-            ' This row has no "R" check, so the quotient is computed whatever its factor box
-            ' holds.
+            ' This row has no "R" check, so the quotient is computed whenever its factor box
+            ' holds no 0.
             If CDbl(is_leer(EG_R1_HK.Text)) <> 0 Then EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
         Else
             EG_R1_HR.Text = ""

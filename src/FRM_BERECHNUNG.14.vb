@@ -96,8 +96,8 @@ Partial Public Class FRM_BERECHNUNG
         End If
     End Sub
     ''' <summary>
-    ''' Room 1 of the attic floor has no code check. Its ratio is computed on every numeric entry,
-    ''' even when its code is "R".
+    ''' Room 1 of the attic floor has no "R" check. Its ratio is computed on every numeric entry
+    ''' while its circuit count is not 0.
     ''' </summary>
     Private Sub DG_R1_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R1_HR.TextChanged
         If IsNumeric(DG_R1_HR.Text) = True Then

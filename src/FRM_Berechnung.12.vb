@@ -185,7 +185,7 @@ Partial Public Class FRM_BERECHNUNG
 
 
             ' Unlike the other rooms' handlers, this one has no "R" check, so the length per
-            ' circuit is always computed from OG1_R1_HK, whatever that box holds.
+            ' circuit is computed from OG1_R1_HK whenever that box holds no 0.
             If CDbl(is_leer(OG1_R1_HK.Text)) <> 0 Then OG1_R1_HKL.Text = is_leer(OG1_R1_HR.Text) / is_leer(OG1_R1_HK.Text)
 
 
