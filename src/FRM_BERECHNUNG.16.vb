@@ -18,7 +18,7 @@ Partial Public Class FRM_BERECHNUNG
             KG_HK.Text = Aufrunden(CDbl(is_leer(KG_R1_HK.Text)) + CDbl(is_leer(KG_R2_HK.Text)) + CDbl(is_leer(KG_R3_HK.Text)) + CDbl(is_leer(KG_R4_HK.Text)) + CDbl(is_leer(KG_R5_HK.Text)) + CDbl(is_leer(KG_R6_HK.Text)) + CDbl(is_leer(KG_R7_HK.Text)) + CDbl(is_leer(KG_R8_HK.Text)) + CDbl(is_leer(KG_R9_HK.Text)) + CDbl(is_leer(KG_R10_HK.Text)) + CDbl(is_leer(KG_R11_HK.Text)) + is_leer(KG_R12_HK.Text))
 
         Else
-            If IsNumeric(KG_R1_HK.Text) Then
+            If IsNumeric(KG_R1_HK.Text) OrElse KG_R1_HK.Text = "" Then
                 ' The total comes first, then this row's ratio HR / HK. For example, HR 60 with HK
                 ' 4 gives 15.
                 KG_HK.Text = Aufrunden(CDbl(is_leer(KG_R1_HK.Text)) + CDbl(is_leer(KG_R2_HK.Text)) + CDbl(is_leer(KG_R3_HK.Text)) + CDbl(is_leer(KG_R4_HK.Text)) + CDbl(is_leer(KG_R5_HK.Text)) + CDbl(is_leer(KG_R6_HK.Text)) + CDbl(is_leer(KG_R7_HK.Text)) + CDbl(is_leer(KG_R8_HK.Text)) + CDbl(is_leer(KG_R9_HK.Text)) + CDbl(is_leer(KG_R10_HK.Text)) + CDbl(is_leer(KG_R11_HK.Text)) + is_leer(KG_R12_HK.Text))
@@ -29,8 +29,9 @@ Partial Public Class FRM_BERECHNUNG
                 End If
             Else
                 ' Writing 0 raises this handler again. The second pass sees numeric text and
-                ' recomputes KG_HK with this row counted as zero, so any non-numeric entry ends up
-                ' as 0.
+                ' recomputes KG_HK with this row counted as zero, so any non-numeric entry other
+                ' than an emptied box ends up as 0. An emptied box stays empty, so digits typed
+                ' next are not joined to a 0.
                 KG_R1_HK.Text = 0
 
             End If
@@ -49,7 +50,7 @@ Partial Public Class FRM_BERECHNUNG
             EG_R1_HKL.Text = ""
             EG_HK.Text = Aufrunden(CDbl(is_leer(EG_R1_HK.Text)) + CDbl(is_leer(EG_R2_HK.Text)) + CDbl(is_leer(EG_R3_HK.Text)) + CDbl(is_leer(EG_R4_HK.Text)) + CDbl(is_leer(EG_R5_HK.Text)) + CDbl(is_leer(EG_R6_HK.Text)) + CDbl(is_leer(EG_R7_HK.Text)) + CDbl(is_leer(EG_R8_HK.Text)) + CDbl(is_leer(EG_R9_HK.Text)) + CDbl(is_leer(EG_R10_HK.Text)) + CDbl(is_leer(EG_R11_HK.Text)) + CDbl(is_leer(EG_R12_HK.Text)))
         Else
-            If IsNumeric(EG_R1_HK.Text) Then
+            If IsNumeric(EG_R1_HK.Text) OrElse EG_R1_HK.Text = "" Then
                 EG_HK.Text = Aufrunden(CDbl(is_leer(EG_R1_HK.Text)) + CDbl(is_leer(EG_R2_HK.Text)) + CDbl(is_leer(EG_R3_HK.Text)) + CDbl(is_leer(EG_R4_HK.Text)) + CDbl(is_leer(EG_R5_HK.Text)) + CDbl(is_leer(EG_R6_HK.Text)) + CDbl(is_leer(EG_R7_HK.Text)) + CDbl(is_leer(EG_R8_HK.Text)) + CDbl(is_leer(EG_R9_HK.Text)) + CDbl(is_leer(EG_R10_HK.Text)) + CDbl(is_leer(EG_R11_HK.Text)) + CDbl(is_leer(EG_R12_HK.Text)))
                 If CDbl(is_leer(EG_R1_HK.Text)) <> 0 Then
                     EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
@@ -296,7 +297,7 @@ Partial Public Class FRM_BERECHNUNG
             ' redistributes manifolds, actuators, fittings and guide bends for the storey.
             OG1_HK.Text = Aufrunden(CDbl(is_leer(OG1_R1_HK.Text)) + CDbl(is_leer(OG1_R2_HK.Text)) + CDbl(is_leer(OG1_R3_HK.Text)) + CDbl(is_leer(OG1_R4_HK.Text)) + CDbl(is_leer(OG1_R5_HK.Text)) + CDbl(is_leer(OG1_R6_HK.Text)) + CDbl(is_leer(OG1_R7_HK.Text)) + CDbl(is_leer(OG1_R8_HK.Text)) + CDbl(is_leer(OG1_R9_HK.Text)) + CDbl(is_leer(OG1_R10_HK.Text)) + CDbl(is_leer(OG1_R11_HK.Text)) + CDbl(is_leer(OG1_R12_HK.Text)))
         Else
-            If IsNumeric(OG1_R1_HK.Text) Then
+            If IsNumeric(OG1_R1_HK.Text) OrElse OG1_R1_HK.Text = "" Then
                 ' This assignment cascades into OG1_HK_TextChanged as well, so every derived OG1
                 ' quantity follows each change to row 1.
                 OG1_HK.Text = Aufrunden(CDbl(is_leer(OG1_R1_HK.Text)) + CDbl(is_leer(OG1_R2_HK.Text)) + CDbl(is_leer(OG1_R3_HK.Text)) + CDbl(is_leer(OG1_R4_HK.Text)) + CDbl(is_leer(OG1_R5_HK.Text)) + CDbl(is_leer(OG1_R6_HK.Text)) + CDbl(is_leer(OG1_R7_HK.Text)) + CDbl(is_leer(OG1_R8_HK.Text)) + CDbl(is_leer(OG1_R9_HK.Text)) + CDbl(is_leer(OG1_R10_HK.Text)) + CDbl(is_leer(OG1_R11_HK.Text)) + CDbl(is_leer(OG1_R12_HK.Text)))
@@ -437,7 +438,7 @@ Partial Public Class FRM_BERECHNUNG
             ' quantities.
             OG2_HK.Text = Aufrunden(CDbl(is_leer(OG2_R1_HK.Text)) + CDbl(is_leer(OG2_R2_HK.Text)) + CDbl(is_leer(OG2_R3_HK.Text)) + CDbl(is_leer(OG2_R4_HK.Text)) + CDbl(is_leer(OG2_R5_HK.Text)) + CDbl(is_leer(OG2_R6_HK.Text)) + CDbl(is_leer(OG2_R7_HK.Text)) + CDbl(is_leer(OG2_R8_HK.Text)) + CDbl(is_leer(OG2_R9_HK.Text)) + CDbl(is_leer(OG2_R10_HK.Text)) + CDbl(is_leer(OG2_R11_HK.Text)) + CDbl(is_leer(OG2_R12_HK.Text)))
         Else
-            If IsNumeric(OG2_R1_HK.Text) Then
+            If IsNumeric(OG2_R1_HK.Text) OrElse OG2_R1_HK.Text = "" Then
                 OG2_HK.Text = Aufrunden(CDbl(is_leer(OG2_R1_HK.Text)) + CDbl(is_leer(OG2_R2_HK.Text)) + CDbl(is_leer(OG2_R3_HK.Text)) + CDbl(is_leer(OG2_R4_HK.Text)) + CDbl(is_leer(OG2_R5_HK.Text)) + CDbl(is_leer(OG2_R6_HK.Text)) + CDbl(is_leer(OG2_R7_HK.Text)) + CDbl(is_leer(OG2_R8_HK.Text)) + CDbl(is_leer(OG2_R9_HK.Text)) + CDbl(is_leer(OG2_R10_HK.Text)) + CDbl(is_leer(OG2_R11_HK.Text)) + CDbl(is_leer(OG2_R12_HK.Text)))
                 If CDbl(is_leer(OG2_R1_HK.Text)) <> 0 Then
                     OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)

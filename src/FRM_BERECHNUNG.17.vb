@@ -35,7 +35,7 @@ Partial Public Class FRM_BERECHNUNG
 
         ' Non-numeric input is replaced by 0. That assignment raises TextChanged again, and on
         ' that pass this branch runs and the total is rebuilt.
-        If IsNumeric(DG_R1_HK.Text) Then
+        If IsNumeric(DG_R1_HK.Text) OrElse DG_R1_HK.Text = "" Then
             Dim hk_summe_dg As Double = CDbl(is_leer(DG_R1_HK.Text)) + _
                                        CDbl(is_leer(DG_R2_HK.Text)) + _
                                        CDbl(is_leer(DG_R3_HK.Text)) + _

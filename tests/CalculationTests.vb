@@ -97,9 +97,9 @@ Public Class CalculationTests
                          main.KG_R3_HR.Text = ""
                          main.KG_R3_HK.Text = ""
                          AssertFields(main, "KG_HR=271 KG_HK=3")
-                         main.KG_R1_HK.Text = "0"
+                         main.KG_R1_HK.Text = ""
                          main.KG_R2_HK.Text = "0"
-                         AssertFields(main, "KG_R1_HKL= KG_R2_HKL=0 KG_R2_HR=0")
+                         AssertFields(main, "KG_R1_HK= KG_R1_HKL= KG_R2_HKL=0 KG_R2_HR=0 KG_HK=0")
                      End Sub)
     End Sub
 
