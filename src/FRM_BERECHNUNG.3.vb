@@ -33,8 +33,8 @@ Partial Public Class FRM_BERECHNUNG
             fmlfile = filename
         End If
 
-        ' The text box takes the new path before the file is opened. If creating or writing the
-        ' file throws, the box already names a file that may not hold a complete save.
+        ' The text box takes the new path before the file is written. If building or writing the
+        ' document throws, the box already names a file that does not hold this save.
         INPUT_FILENAME.Text = fmlfile
 
         ' Indentation only adds whitespace between elements. With the default settings the file is
