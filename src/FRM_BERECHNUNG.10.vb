@@ -170,7 +170,7 @@ Partial Public Class FRM_BERECHNUNG
 
         If IsNumeric(KG_R1_HR.Text) = True Then
 
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             ' Room 1 recomputes its per-circuit length whenever its circuit count is not 0. Rooms 2
             ' to 7 also skip this when their circuit field reads "R".
@@ -180,7 +180,7 @@ Partial Public Class FRM_BERECHNUNG
             ' IsNumeric and setting "" a second time does not change the text, so the handler
             ' stops there.
             KG_R1_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
     End Sub
 
@@ -190,7 +190,7 @@ Partial Public Class FRM_BERECHNUNG
             ' The circuit field is upper-cased first, so "r" and "R" both count as the marker in
             ' the test below.
             Dim hk = StrConv(KG_R2_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             ' When the circuit field holds "R", the per-circuit length keeps its previous value
             ' while the total above is still refreshed.
@@ -206,7 +206,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             KG_R2_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
     End Sub
 
@@ -217,14 +217,14 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R3_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R3_HR.TextChanged
         If IsNumeric(KG_R3_HR.Text) = True Then
             Dim hk = StrConv(KG_R3_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
             If hk <> "R" AndAlso CDbl(is_leer(KG_R3_HK.Text)) <> 0 Then
 
                 KG_R3_HKL.Text = is_leer(KG_R3_HR.Text) / is_leer(KG_R3_HK.Text)
             End If
         Else
             KG_R3_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
         End If
     End Sub
@@ -235,14 +235,14 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R4_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R4_HR.TextChanged
         If IsNumeric(KG_R4_HR.Text) = True Then
             Dim hk = StrConv(KG_R4_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk <> "R" AndAlso CDbl(is_leer(KG_R4_HK.Text)) <> 0 Then
                 KG_R4_HKL.Text = is_leer(KG_R4_HR.Text) / is_leer(KG_R4_HK.Text)
             End If
         Else
             KG_R4_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
         End If
     End Sub
@@ -253,14 +253,14 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R5_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R5_HR.TextChanged
         If IsNumeric(KG_R5_HR.Text) = True Then
             Dim hk = StrConv(KG_R5_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk <> "R" AndAlso CDbl(is_leer(KG_R5_HK.Text)) <> 0 Then
                 KG_R5_HKL.Text = is_leer(KG_R5_HR.Text) / is_leer(KG_R5_HK.Text)
             End If
         Else
             KG_R5_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
         End If
     End Sub
@@ -271,14 +271,14 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R6_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R6_HR.TextChanged
         If IsNumeric(KG_R6_HR.Text) = True Then
             Dim hk = StrConv(KG_R6_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk <> "R" AndAlso CDbl(is_leer(KG_R6_HK.Text)) <> 0 Then
                 KG_R6_HKL.Text = is_leer(KG_R6_HR.Text) / is_leer(KG_R6_HK.Text)
             End If
         Else
             KG_R6_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
         End If
     End Sub
@@ -289,14 +289,14 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub KG_R7_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KG_R7_HR.TextChanged
         If IsNumeric(KG_R7_HR.Text) = True Then
             Dim hk = StrConv(KG_R7_HK.Text, VbStrConv.Uppercase)
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk <> "R" AndAlso CDbl(is_leer(KG_R7_HK.Text)) <> 0 Then
                 KG_R7_HKL.Text = is_leer(KG_R7_HR.Text) / is_leer(KG_R7_HK.Text)
             End If
         Else
             KG_R7_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
         End If
     End Sub

@@ -22,10 +22,7 @@ Partial Public Class FRM_BERECHNUNG
             ' so the total stays correct whichever row is edited. With amounts 100 and 20 and the
             ' rest empty, the total reads 120. The Double sum is turned into text in the current
             ' culture's format.
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             ' The total is recomputed before this check, so a row marked "R" still counts toward
             ' the group total. Only its quotient is skipped, and whatever that row's quotient box
@@ -41,10 +38,7 @@ Partial Public Class FRM_BERECHNUNG
             ' when the total is recomputed. Clearing the box raises this handler again with empty text,
             ' and that run takes this branch too.
             KG_R8_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
 
 
@@ -60,10 +54,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(KG_R9_HK.Text, VbStrConv.Uppercase)
 
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk = "R" Then
                 Exit Sub
@@ -72,10 +63,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(KG_R9_HK.Text)) <> 0 Then KG_R9_HKL.Text = is_leer(KG_R9_HR.Text) / is_leer(KG_R9_HK.Text)
         Else
             KG_R9_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
 
     End Sub
@@ -89,10 +77,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(KG_R10_HK.Text, VbStrConv.Uppercase)
 
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk = "R" Then
                 Exit Sub
@@ -101,10 +86,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(KG_R10_HK.Text)) <> 0 Then KG_R10_HKL.Text = is_leer(KG_R10_HR.Text) / is_leer(KG_R10_HK.Text)
         Else
             KG_R10_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
     End Sub
 
@@ -117,10 +99,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(KG_R11_HK.Text, VbStrConv.Uppercase)
 
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk = "R" Then
                 Exit Sub
@@ -129,10 +108,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(KG_R11_HK.Text)) <> 0 Then KG_R11_HKL.Text = is_leer(KG_R11_HR.Text) / is_leer(KG_R11_HK.Text)
         Else
             KG_R11_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
 
     End Sub
@@ -146,10 +122,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(KG_R12_HK.Text, VbStrConv.Uppercase)
 
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
 
             If hk = "R" Then
                 Exit Sub
@@ -158,10 +131,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(KG_R12_HK.Text)) <> 0 Then KG_R12_HKL.Text = is_leer(KG_R12_HR.Text) / is_leer(KG_R12_HK.Text)
         Else
             KG_R12_HR.Text = ""
-            KG_HR.Text = CDbl(is_leer(KG_R1_HR.Text)) + CDbl(is_leer(KG_R2_HR.Text)) + CDbl(is_leer(KG_R3_HR.Text)) + _
-                  CDbl(is_leer(KG_R4_HR.Text)) + CDbl(is_leer(KG_R5_HR.Text)) + CDbl(is_leer(KG_R6_HR.Text)) + _
-                  CDbl(is_leer(KG_R7_HR.Text)) + CDbl(is_leer(KG_R8_HR.Text)) + CDbl(is_leer(KG_R9_HR.Text)) + _
-                  CDbl(is_leer(KG_R10_HR.Text)) + CDbl(is_leer(KG_R11_HR.Text)) + CDbl(is_leer(KG_R12_HR.Text))
+            KG_HR.Text = Rohrsumme("KG")
         End If
 
     End Sub
@@ -171,20 +141,14 @@ Partial Public Class FRM_BERECHNUNG
     ''' </summary>
     Private Sub EG_R1_HR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EG_R1_HR.TextChanged
         If IsNumeric(EG_R1_HR.Text) Then
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             ' This row has no "R" check, so the quotient is computed whenever its factor box
             ' holds no 0.
             If CDbl(is_leer(EG_R1_HK.Text)) <> 0 Then EG_R1_HKL.Text = is_leer(EG_R1_HR.Text) / is_leer(EG_R1_HK.Text)
         Else
             EG_R1_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
 
@@ -201,10 +165,7 @@ Partial Public Class FRM_BERECHNUNG
 
             ' The total is computed before the "R" check here as well, so a marked row still adds
             ' to the second group's total.
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -213,10 +174,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R2_HK.Text)) <> 0 Then EG_R2_HKL.Text = is_leer(EG_R2_HR.Text) / is_leer(EG_R2_HK.Text)
         Else
             EG_R2_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
     End Sub
 
@@ -226,10 +184,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(EG_R3_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -238,10 +193,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R3_HK.Text)) <> 0 Then EG_R3_HKL.Text = is_leer(EG_R3_HR.Text) / is_leer(EG_R3_HK.Text)
         Else
             EG_R3_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -252,10 +204,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(EG_R4_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -264,10 +213,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R4_HK.Text)) <> 0 Then EG_R4_HKL.Text = is_leer(EG_R4_HR.Text) / is_leer(EG_R4_HK.Text)
         Else
             EG_R4_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -278,10 +224,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(EG_R5_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -290,10 +233,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R5_HK.Text)) <> 0 Then EG_R5_HKL.Text = is_leer(EG_R5_HR.Text) / is_leer(EG_R5_HK.Text)
         Else
             EG_R5_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -304,10 +244,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim hk As String
             hk = StrConv(EG_R6_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -316,10 +253,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R6_HK.Text)) <> 0 Then EG_R6_HKL.Text = is_leer(EG_R6_HR.Text) / is_leer(EG_R6_HK.Text)
         Else
             EG_R6_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -331,10 +265,7 @@ Partial Public Class FRM_BERECHNUNG
             hk = StrConv(EG_R7_HK.Text, VbStrConv.Uppercase)
 
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If hk = "R" Then
                 Exit Sub
@@ -343,10 +274,7 @@ Partial Public Class FRM_BERECHNUNG
             If CDbl(is_leer(EG_R7_HK.Text)) <> 0 Then EG_R7_HKL.Text = is_leer(EG_R7_HR.Text) / is_leer(EG_R7_HK.Text)
         Else
             EG_R7_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) + CDbl(is_leer(EG_R3_HR.Text)) + _
-                  CDbl(is_leer(EG_R4_HR.Text)) + CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) + _
-                  CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) + CDbl(is_leer(EG_R9_HR.Text)) + _
-                  CDbl(is_leer(EG_R10_HR.Text)) + CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub

@@ -17,7 +17,7 @@ Partial Public Class FRM_BERECHNUNG
             ' All twelve room entries are read, not only this one, so after this edit the floor
             ' total matches what every box holds. For example, rooms at 12.5 and 7.5 with the rest
             ' empty show "20".
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
             ' With "R", the per-circuit field is left as it stood; it is neither cleared nor
             ' recomputed.
             If Not hk = "R" AndAlso CDbl(is_leer(OG1_R8_HK.Text)) <> 0 Then
@@ -30,7 +30,7 @@ Partial Public Class FRM_BERECHNUNG
             ' call comes back here with an unchanged value, and the chain ends after that one
             ' extra pass.
             OG1_R8_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
@@ -40,26 +40,26 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub OG1_R9_HR_TextChanged(sender As Object, e As EventArgs) Handles OG1_R9_HR.TextChanged
         If IsNumeric(OG1_R9_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R9_HK.Text, VbStrConv.Uppercase)
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
             If Not hk = "R" AndAlso CDbl(is_leer(OG1_R9_HK.Text)) <> 0 Then
                 OG1_R9_HKL.Text = is_leer(OG1_R9_HR.Text) / is_leer(OG1_R9_HK.Text)
             End If
         Else
             OG1_R9_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
     Private Sub OG1_R10_HR_TextChanged(sender As Object, e As EventArgs) Handles OG1_R10_HR.TextChanged
         If IsNumeric(OG1_R10_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R10_HK.Text, VbStrConv.Uppercase)
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
             If Not hk = "R" AndAlso CDbl(is_leer(OG1_R10_HK.Text)) <> 0 Then
                 OG1_R10_HKL.Text = is_leer(OG1_R10_HR.Text) / is_leer(OG1_R10_HK.Text)
             End If
         Else
             OG1_R10_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
         End If
     End Sub
@@ -67,26 +67,26 @@ Partial Public Class FRM_BERECHNUNG
     Private Sub OG1_R11_HR_TextChanged(sender As Object, e As EventArgs) Handles OG1_R11_HR.TextChanged
         If IsNumeric(OG1_R11_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R11_HK.Text, VbStrConv.Uppercase)
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
             If Not hk = "R" AndAlso CDbl(is_leer(OG1_R11_HK.Text)) <> 0 Then
                 OG1_R11_HKL.Text = is_leer(OG1_R11_HR.Text) / is_leer(OG1_R11_HK.Text)
             End If
         Else
             OG1_R11_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
     Private Sub OG1_R12_HR_TextChanged(sender As Object, e As EventArgs) Handles OG1_R12_HR.TextChanged
         If IsNumeric(OG1_R12_HR.Text) = True Then
             Dim hk As String = StrConv(OG1_R12_HK.Text, VbStrConv.Uppercase)
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
             If Not hk = "R" AndAlso CDbl(is_leer(OG1_R12_HK.Text)) <> 0 Then
                 OG1_R12_HKL.Text = is_leer(OG1_R12_HR.Text) / is_leer(OG1_R12_HK.Text)
             End If
         Else
             OG1_R12_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) + CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) + CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) + CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) + CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) + CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
 
         End If
@@ -96,12 +96,12 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG2_R1_HR.Text) = True Then
             ' Builds the same twelve-room total as the first floor, but from the second-floor
             ' boxes into OG2_HR.
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If CDbl(is_leer(OG2_R1_HK.Text)) <> 0 Then OG2_R1_HKL.Text = is_leer(OG2_R1_HR.Text) / is_leer(OG2_R1_HK.Text)
         Else
             ' Clearing re-enters this handler once with empty text, and the chain ends there.
             OG2_R1_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -110,7 +110,7 @@ Partial Public Class FRM_BERECHNUNG
         ' then divide unless the circuit field is "R".
         If IsNumeric(OG2_R2_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R2_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             ' The comparison uses the upper-cased copy, so the circuit box itself keeps whatever
             ' case was typed.
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R2_HK.Text)) <> 0 Then
@@ -118,76 +118,76 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             OG2_R2_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub OG2_R3_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R3_HR.TextChanged
         If IsNumeric(OG2_R3_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R3_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R3_HK.Text)) <> 0 Then
                 OG2_R3_HKL.Text = is_leer(OG2_R3_HR.Text) / is_leer(OG2_R3_HK.Text)
             End If
         Else
             OG2_R3_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub OG2_R4_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R4_HR.TextChanged
         If IsNumeric(OG2_R4_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R4_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
 
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R4_HK.Text)) <> 0 Then
                 OG2_R4_HKL.Text = is_leer(OG2_R4_HR.Text) / is_leer(OG2_R4_HK.Text)
             End If
         Else
             OG2_R4_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub OG2_R5_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R5_HR.TextChanged
         If IsNumeric(OG2_R5_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R5_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
 
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R5_HK.Text)) <> 0 Then
                 OG2_R5_HKL.Text = is_leer(OG2_R5_HR.Text) / is_leer(OG2_R5_HK.Text)
             End If
         Else
             OG2_R5_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub OG2_R6_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R6_HR.TextChanged
         If IsNumeric(OG2_R6_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R6_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
 
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R6_HK.Text)) <> 0 Then
                 OG2_R6_HKL.Text = is_leer(OG2_R6_HR.Text) / is_leer(OG2_R6_HK.Text)
             End If
         Else
             OG2_R6_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ' OG2//////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub OG2_R7_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R7_HR.TextChanged
         If IsNumeric(OG2_R7_HR.Text) = True Then
             Dim hk As String = StrConv(OG2_R7_HK.Text, VbStrConv.Uppercase)
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
 
             If Not hk = "R" AndAlso CDbl(is_leer(OG2_R7_HK.Text)) <> 0 Then
                 OG2_R7_HKL.Text = is_leer(OG2_R7_HR.Text) / is_leer(OG2_R7_HK.Text)
             End If
         Else
             OG2_R7_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
 End Class

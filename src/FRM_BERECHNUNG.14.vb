@@ -18,7 +18,7 @@ Partial Public Class FRM_BERECHNUNG
             ' change. This keeps it correct no matter which room was edited or in which order.
             ' Example: rooms holding 120, 80 and 45.5 give 245.5. The Double is written back as
             ' text using the current culture.
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             ' When the code is "R" the ratio box is left untouched, so it keeps whatever it showed
             ' before.
             If strHK <> "R" AndAlso CDbl(is_leer(OG2_R8_HK.Text)) <> 0 Then
@@ -32,7 +32,7 @@ Partial Public Class FRM_BERECHNUNG
             ' is then rebuilt without this room. Clearing changes Text, which raises TextChanged
             ' again; the empty text fails IsNumeric and lands here once more.
             OG2_R8_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     Private Sub OG2_R9_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R9_HR.TextChanged
@@ -41,13 +41,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(OG2_R9_HK.Text, VbStrConv.Uppercase)
 
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If strHK <> "R" AndAlso CDbl(is_leer(OG2_R9_HK.Text)) <> 0 Then
                 OG2_R9_HKL.Text = is_leer(OG2_R9_HR.Text) / is_leer(OG2_R9_HK.Text)
             End If
         Else
             OG2_R9_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     Private Sub OG2_R10_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R10_HR.TextChanged
@@ -56,13 +56,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(OG2_R10_HK.Text, VbStrConv.Uppercase)
 
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If strHK <> "R" AndAlso CDbl(is_leer(OG2_R10_HK.Text)) <> 0 Then
                 OG2_R10_HKL.Text = is_leer(OG2_R10_HR.Text) / is_leer(OG2_R10_HK.Text)
             End If
         Else
             OG2_R10_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     Private Sub OG2_R11_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R11_HR.TextChanged
@@ -71,13 +71,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(OG2_R11_HK.Text, VbStrConv.Uppercase)
 
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If strHK <> "R" AndAlso CDbl(is_leer(OG2_R11_HK.Text)) <> 0 Then
                 OG2_R11_HKL.Text = is_leer(OG2_R11_HR.Text) / is_leer(OG2_R11_HK.Text)
             End If
         Else
             OG2_R11_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     Private Sub OG2_R12_HR_TextChanged(sender As Object, e As EventArgs) Handles OG2_R12_HR.TextChanged
@@ -86,13 +86,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(OG2_R12_HK.Text, VbStrConv.Uppercase)
 
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
             If strHK <> "R" AndAlso CDbl(is_leer(OG2_R12_HK.Text)) <> 0 Then
                 OG2_R12_HKL.Text = is_leer(OG2_R12_HR.Text) / is_leer(OG2_R12_HK.Text)
             End If
         Else
             OG2_R12_HR.Text = ""
-            OG2_HR.Text = CDbl(is_leer(OG2_R1_HR.Text)) + CDbl(is_leer(OG2_R2_HR.Text)) + CDbl(is_leer(OG2_R3_HR.Text)) + CDbl(is_leer(OG2_R4_HR.Text)) + CDbl(is_leer(OG2_R5_HR.Text)) + CDbl(is_leer(OG2_R6_HR.Text)) + CDbl(is_leer(OG2_R7_HR.Text)) + CDbl(is_leer(OG2_R8_HR.Text)) + CDbl(is_leer(OG2_R9_HR.Text)) + CDbl(is_leer(OG2_R10_HR.Text)) + CDbl(is_leer(OG2_R11_HR.Text)) + CDbl(is_leer(OG2_R12_HR.Text))
+            OG2_HR.Text = Rohrsumme("OG2")
         End If
     End Sub
     ''' <summary>
@@ -103,13 +103,13 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(DG_R1_HR.Text) = True Then
             ' As on the upper floor, all twelve attic boxes are summed on every numeric change, so
             ' the total never depends on edit order.
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If CDbl(is_leer(DG_R1_HK.Text)) <> 0 Then DG_R1_HKL.Text = is_leer(DG_R1_HR.Text) / is_leer(DG_R1_HK.Text)
         Else
             ' The same clearing rule applies here. An emptied or non-numeric room 1 box leaves
             ' DG_R1_HKL as it was, and DG_HR is rebuilt without it.
             DG_R1_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     ''' <summary>
@@ -121,13 +121,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R2_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R2_HK.Text)) <> 0 Then
                 DG_R2_HKL.Text = is_leer(DG_R2_HR.Text) / is_leer(DG_R2_HK.Text)
             End If
         Else
             DG_R2_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     Private Sub DG_R3_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R3_HR.TextChanged
@@ -136,13 +136,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R3_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R3_HK.Text)) <> 0 Then
                 DG_R3_HKL.Text = is_leer(DG_R3_HR.Text) / is_leer(DG_R3_HK.Text)
             End If
         Else
             DG_R3_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     Private Sub DG_R4_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R4_HR.TextChanged
@@ -151,13 +151,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R4_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R4_HK.Text)) <> 0 Then
                 DG_R4_HKL.Text = is_leer(DG_R4_HR.Text) / is_leer(DG_R4_HK.Text)
             End If
         Else
             DG_R4_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     Private Sub DG_R5_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R5_HR.TextChanged
@@ -166,13 +166,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R5_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R5_HK.Text)) <> 0 Then
                 DG_R5_HKL.Text = is_leer(DG_R5_HR.Text) / is_leer(DG_R5_HK.Text)
             End If
         Else
             DG_R5_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     Private Sub DG_R6_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R6_HR.TextChanged
@@ -181,13 +181,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R6_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R6_HK.Text)) <> 0 Then
                 DG_R6_HKL.Text = is_leer(DG_R6_HR.Text) / is_leer(DG_R6_HK.Text)
             End If
         Else
             DG_R6_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
     Private Sub DG_R7_HR_TextChanged(sender As Object, e As EventArgs) Handles DG_R7_HR.TextChanged
@@ -196,13 +196,13 @@ Partial Public Class FRM_BERECHNUNG
 
             strHK = StrConv(DG_R7_HK.Text, VbStrConv.Uppercase)
 
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If strHK <> "R" AndAlso CDbl(is_leer(DG_R7_HK.Text)) <> 0 Then
                 DG_R7_HKL.Text = is_leer(DG_R7_HR.Text) / is_leer(DG_R7_HK.Text)
             End If
         Else
             DG_R7_HR.Text = ""
-            DG_HR.Text = CDbl(is_leer(DG_R1_HR.Text)) + CDbl(is_leer(DG_R2_HR.Text)) + CDbl(is_leer(DG_R3_HR.Text)) + CDbl(is_leer(DG_R4_HR.Text)) + CDbl(is_leer(DG_R5_HR.Text)) + CDbl(is_leer(DG_R6_HR.Text)) + CDbl(is_leer(DG_R7_HR.Text)) + CDbl(is_leer(DG_R8_HR.Text)) + CDbl(is_leer(DG_R9_HR.Text)) + CDbl(is_leer(DG_R10_HR.Text)) + CDbl(is_leer(DG_R11_HR.Text)) + CDbl(is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 

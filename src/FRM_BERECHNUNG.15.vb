@@ -12,91 +12,61 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(DG_R8_HR.Text) Then
             ' Upper-casing makes "r" and "R" the same marker, so no division is tried on that row.
             Dim hk As String = StrConv(DG_R8_HK.Text, VbStrConv.Uppercase)
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If hk <> "R" AndAlso CDbl(Is_leer(DG_R8_HK.Text)) <> 0 Then
                 ' Loop length is HR divided by HK, e.g. 80 in HR and 2 in HK give 40 in HKL.
                 DG_R8_HKL.Text = Is_leer(DG_R8_HR.Text) / Is_leer(DG_R8_HK.Text)
             End If
         Else : DG_R8_HR.Text = ""
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 
     Private Sub DG_R9_HR_TextChanged(sender As Object, e As System.EventArgs) Handles DG_R9_HR.TextChanged
         If IsNumeric(DG_R9_HR.Text) Then
             Dim hk As String = StrConv(DG_R9_HK.Text, VbStrConv.Uppercase)
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If hk <> "R" AndAlso CDbl(Is_leer(DG_R9_HK.Text)) <> 0 Then
                 DG_R9_HKL.Text = Is_leer(DG_R9_HR.Text) / Is_leer(DG_R9_HK.Text)
             End If
         Else : DG_R9_HR.Text = ""
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 
     Private Sub DG_R10_HR_TextChanged(sender As Object, e As System.EventArgs) Handles DG_R10_HR.TextChanged
         If IsNumeric(DG_R10_HR.Text) Then
             Dim hk As String = StrConv(DG_R10_HK.Text, VbStrConv.Uppercase)
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If hk <> "R" AndAlso CDbl(Is_leer(DG_R10_HK.Text)) <> 0 Then
                 DG_R10_HKL.Text = Is_leer(DG_R10_HR.Text) / Is_leer(DG_R10_HK.Text)
             End If
         Else : DG_R10_HR.Text = ""
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 
     Private Sub DG_R11_HR_TextChanged(sender As Object, e As System.EventArgs) Handles DG_R11_HR.TextChanged
         If IsNumeric(DG_R11_HR.Text) Then
             Dim hk As String = StrConv(DG_R11_HK.Text, VbStrConv.Uppercase)
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If hk <> "R" AndAlso CDbl(Is_leer(DG_R11_HK.Text)) <> 0 Then
                 DG_R11_HKL.Text = Is_leer(DG_R11_HR.Text) / Is_leer(DG_R11_HK.Text)
             End If
         Else : DG_R11_HR.Text = ""
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 
     Private Sub DG_R12_HR_TextChanged(sender As Object, e As System.EventArgs) Handles DG_R12_HR.TextChanged
         If IsNumeric(DG_R12_HR.Text) Then
             Dim hk As String = StrConv(DG_R12_HK.Text, VbStrConv.Uppercase)
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
             If hk <> "R" AndAlso CDbl(Is_leer(DG_R12_HK.Text)) <> 0 Then
                 DG_R12_HKL.Text = Is_leer(DG_R12_HR.Text) / Is_leer(DG_R12_HK.Text)
             End If
         Else : DG_R12_HR.Text = ""
-            DG_HR.Text = CDbl(Is_leer(DG_R1_HR.Text)) + CDbl(Is_leer(DG_R2_HR.Text)) + CDbl(Is_leer(DG_R3_HR.Text)) + _
-            CDbl(Is_leer(DG_R4_HR.Text)) + CDbl(Is_leer(DG_R5_HR.Text)) + CDbl(Is_leer(DG_R6_HR.Text)) + CDbl(Is_leer(DG_R7_HR.Text)) + _
-            CDbl(Is_leer(DG_R8_HR.Text)) + CDbl(Is_leer(DG_R9_HR.Text)) + CDbl(Is_leer(DG_R10_HR.Text)) + CDbl(Is_leer(DG_R11_HR.Text)) + _
-            CDbl(Is_leer(DG_R12_HR.Text))
+            DG_HR.Text = Rohrsumme("DG")
         End If
     End Sub
 

@@ -14,6 +14,18 @@ Partial Public Class FRM_BERECHNUNG
         Return CType(Me.Controls.Find(name, True)(0), ComboBox)
     End Function
 
+    ''' <summary>
+    ''' Adds the pipe lengths of all twelve rooms of the floor ETAGE in room order; an empty box
+    ''' counts as 0. For example, "KG" sums KG_R1_HR to KG_R12_HR.
+    ''' </summary>
+    Function Rohrsumme(ETAGE As String) As Double
+        Dim summe As Double = 0
+        For raum = 1 To 12
+            summe += CDbl(is_leer(getTextboxByString(ETAGE & "_R" & raum & "_HR").Text))
+        Next
+        Return summe
+    End Function
+
     Function HK_Change(RAUM As String, ETAGE As String)
 
         Dim VA As String = ETAGE & "_R" & RAUM & "_VA"

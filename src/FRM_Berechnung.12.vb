@@ -23,12 +23,7 @@ Partial Public Class FRM_BERECHNUNG
             ' to each of them. Example: rooms at 40 and 25.5 with the rest at 0 give 65.5. Parsing
             ' and the displayed result follow the current culture, so "25,5" reads as 25.5 under a
             ' German locale.
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             ' For an "R" room the per-circuit box is left as it was, not cleared.
             If HKMenge = "R" Then
@@ -42,12 +37,7 @@ Partial Public Class FRM_BERECHNUNG
             ' call also lands here and the box stays empty. EG_HR is recomputed on this path too,
             ' so the floor total no longer includes the removed value.
             Me.EG_R8_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
     End Sub
 
@@ -57,12 +47,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.EG_R9_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If HKMenge = "R" Then
             Else
@@ -70,12 +55,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             EG_R9_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -86,12 +66,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.EG_R10_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If HKMenge = "R" Then
             Else
@@ -99,12 +74,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             EG_R10_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -115,12 +85,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.EG_R11_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If HKMenge = "R" Then
             Else
@@ -128,12 +93,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             EG_R11_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -144,12 +104,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.EG_R12_HK.Text, VbStrConv.Uppercase)
 
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
 
             If HKMenge = "R" Then
             Else
@@ -157,12 +112,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             EG_R12_HR.Text = ""
-            EG_HR.Text = CDbl(is_leer(EG_R1_HR.Text)) + CDbl(is_leer(EG_R2_HR.Text)) +
-                                   CDbl(is_leer(EG_R3_HR.Text)) + CDbl(is_leer(EG_R4_HR.Text)) +
-                                   CDbl(is_leer(EG_R5_HR.Text)) + CDbl(is_leer(EG_R6_HR.Text)) +
-                                   CDbl(is_leer(EG_R7_HR.Text)) + CDbl(is_leer(EG_R8_HR.Text)) +
-                                   CDbl(is_leer(EG_R9_HR.Text)) + CDbl(is_leer(EG_R10_HR.Text)) +
-                                   CDbl(is_leer(EG_R11_HR.Text)) + CDbl(is_leer(EG_R12_HR.Text))
+            EG_HR.Text = Rohrsumme("EG")
         End If
 
     End Sub
@@ -176,12 +126,7 @@ Partial Public Class FRM_BERECHNUNG
         If IsNumeric(OG1_R1_HR.Text) Then
 
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
 
             ' Unlike the other rooms' handlers, this one has no "R" check, so the length per
@@ -191,12 +136,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R1_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
@@ -209,12 +149,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.OG1_R2_HK.Text, VbStrConv.Uppercase)
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -223,12 +158,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R2_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
 
     End Sub
@@ -239,12 +169,7 @@ Partial Public Class FRM_BERECHNUNG
             HKMenge = StrConv(Me.OG1_R3_HK.Text, VbStrConv.Uppercase)
 
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -252,12 +177,7 @@ Partial Public Class FRM_BERECHNUNG
             End If
         Else
             OG1_R3_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
@@ -266,12 +186,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.OG1_R4_HK.Text, VbStrConv.Uppercase)
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -280,12 +195,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R4_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
 
     End Sub
@@ -295,12 +205,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.OG1_R5_HK.Text, VbStrConv.Uppercase)
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -309,12 +214,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R5_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
 
     End Sub
@@ -324,12 +224,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.OG1_R6_HK.Text, VbStrConv.Uppercase)
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -338,12 +233,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R6_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
 
     End Sub
@@ -353,12 +243,7 @@ Partial Public Class FRM_BERECHNUNG
             Dim HKMenge As String
             HKMenge = StrConv(Me.OG1_R7_HK.Text, VbStrConv.Uppercase)
 
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
 
             If HKMenge = "R" Then
             Else
@@ -367,12 +252,7 @@ Partial Public Class FRM_BERECHNUNG
 
         Else
             OG1_R7_HR.Text = ""
-            OG1_HR.Text = CDbl(is_leer(OG1_R1_HR.Text)) + CDbl(is_leer(OG1_R2_HR.Text)) +
-                                 CDbl(is_leer(OG1_R3_HR.Text)) + CDbl(is_leer(OG1_R4_HR.Text)) +
-                                 CDbl(is_leer(OG1_R5_HR.Text)) + CDbl(is_leer(OG1_R6_HR.Text)) +
-                                 CDbl(is_leer(OG1_R7_HR.Text)) + CDbl(is_leer(OG1_R8_HR.Text)) +
-                                 CDbl(is_leer(OG1_R9_HR.Text)) + CDbl(is_leer(OG1_R10_HR.Text)) +
-                                 CDbl(is_leer(OG1_R11_HR.Text)) + CDbl(is_leer(OG1_R12_HR.Text))
+            OG1_HR.Text = Rohrsumme("OG1")
         End If
     End Sub
 
