@@ -921,22 +921,20 @@ Partial Public Class FRM_BERECHNUNG
         ' IsNumeric also accepts signs, decimal separators and surrounding blanks, so
         ' KG_calc_schrank can be reached with text such as "-1" or " 2 ". A non-numeric entry
         ' wipes the whole box, not just the last key typed.
-        If IsNumeric(KG_2er.Text) Then
+        If IsNumeric(KG_2er.Text) OrElse KG_2er.Text = "" Then
             KG_calc_schrank()
         Else
-            ' An empty box also counts as not numeric, so clearing the field never reaches
-            ' KG_calc_schrank. Setting Text here fires this handler once more. That second run
-            ' finds the box already empty, so the assignment changes nothing and no further event
-            ' follows.
+            ' Setting Text here fires this handler once more. That second run finds the box
+            ' empty and recalculates the floor without it.
             KG_2er.Text = ""
         End If
     End Sub
 
     ''' <summary>
-    ''' Same rule as the 2er box: only numeric text recalculates, and anything else empties the box.
+    ''' Same rule as the 2er box: numeric or empty text recalculates, and anything else empties the box.
     ''' </summary>
     Private Sub KG_3er_TextChanged(sender As Object, e As EventArgs) Handles KG_3er.TextChanged
-        If IsNumeric(KG_3er.Text) Then
+        If IsNumeric(KG_3er.Text) OrElse KG_3er.Text = "" Then
             KG_calc_schrank()
         Else
             KG_3er.Text = ""
@@ -944,7 +942,7 @@ Partial Public Class FRM_BERECHNUNG
 
     End Sub
     Private Sub KG_4er_TextChanged(sender As Object, e As EventArgs) Handles KG_4er.TextChanged
-        If IsNumeric(KG_4er.Text) Then
+        If IsNumeric(KG_4er.Text) OrElse KG_4er.Text = "" Then
             KG_calc_schrank()
         Else
             KG_4er.Text = ""
@@ -952,7 +950,7 @@ Partial Public Class FRM_BERECHNUNG
     End Sub
 
     Private Sub KG_5er_TextChanged(sender As Object, e As EventArgs) Handles KG_5er.TextChanged
-        If IsNumeric(KG_5er.Text) Then
+        If IsNumeric(KG_5er.Text) OrElse KG_5er.Text = "" Then
             KG_calc_schrank()
         Else
             KG_5er.Text = ""

@@ -6,15 +6,14 @@ Partial Public Class FRM_Zusammenfassung
     ''' original string.
     ''' </summary>
     Private Function is_leer(ByVal feld)
-        ' Only an exactly empty entry becomes 0. A lone space is not empty, passes through, and
-        ' makes CDbl throw.
-        If feld = "" Then
+        ' An empty entry, a lone space or any other text that is not a number becomes 0, so the
+        ' caller's CDbl never meets it.
+        If Not IsNumeric(feld) Then
             is_leer = 0
             Exit Function
         End If
-        ' Non-empty text is returned unchanged. The caller's CDbl parses it with the current
-        ' culture, so "1,5" means 1.5 under German settings, and letters raise
-        ' InvalidCastException.
+        ' Numeric text is returned unchanged. The caller's CDbl parses it with the current
+        ' culture, so "1,5" means 1.5 under German settings.
         is_leer = feld
 
     End Function

@@ -30,9 +30,8 @@ Partial Public Class FRM_Zusammenfassung
     ''' Functions with no return value and act only through the form's boxes.
     ''' </summary>
     Private Function calc_2er()
-        ' Each floor box goes through is_leer and then CDbl. If CDbl gets text that is not a
-        ' number in the current culture, it throws InvalidCastException, and then neither SUM_2er
-        ' nor SUM_VERT changes. Example: KG 2, EG 3, OG1 0, OG2 1, DG 0 gives 6.
+        ' Each floor box goes through is_leer and then CDbl. Text that is not a number in the
+        ' current culture counts as 0. Example: KG 2, EG 3, OG1 0, OG2 1, DG 0 gives 6.
         SUM_2er.Text = CDbl(is_leer(KG_2er.Text)) + _
                        CDbl(is_leer(EG_2er.Text)) + _
                        CDbl(is_leer(OG1_2er.Text)) + _
@@ -286,8 +285,8 @@ Partial Public Class FRM_Zusammenfassung
 
     End Function
     ''' <summary>
-    ''' Five-floor total with the same CDbl rules as the sizes. Text that does not convert stops the
-    ''' update.
+    ''' Five-floor total with the same CDbl rules as the sizes. Text that does not convert counts
+    ''' as 0.
     ''' </summary>
     Private Function calc_THERMOSTAT()
         SUM_THERMOSTAT.Text = CDbl(is_leer(KG_THERMOSTAT.Text)) + _

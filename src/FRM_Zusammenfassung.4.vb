@@ -12,8 +12,8 @@ Partial Public Class FRM_Zusammenfassung
     Private Function calc_Klemmverschraubungen()
         ' CDbl on every term makes + add numbers instead of joining strings, so 2, 3, 0, 0 and 1
         ' give 6, not "23001". CDbl throws InvalidCastException on text it cannot read as a
-        ' number, so every field depends on is_leer returning numeric text. The Double total is
-        ' turned into text in the current culture, so 2.5 shows as "2,5" under German settings.
+        ' number, so is_leer turns such text into 0. The Double total is turned into text in the
+        ' current culture, so 2.5 shows as "2,5" under German settings.
         SUM_Klemmverschraubungen.Text = CDbl(is_leer(KG_Klemmverschraubungen.Text)) + CDbl(is_leer(EG_Klemmverschraubungen.Text)) + CDbl(is_leer(OG1_Klemmverschraubungen.Text)) + CDbl(is_leer(OG2_Klemmverschraubungen.Text)) + CDbl(is_leer(DG_Klemmverschraubungen.Text))
     End Function
     Private Function calc_tackernadeln()

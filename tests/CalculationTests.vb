@@ -87,7 +87,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub ClearedRoomsLeaveTheFloorTotalsAndNoCircuitsLeaveNoEndlessLength()
+    Public Sub ClearedRoomsAndManifoldsLeaveTheFloorTotalsAndNoCircuitsLeaveNoEndlessLength()
         UiThread.Run(Sub()
                          Dim main = UiThread.StartMain("TRUE", "DE_GC")
                          main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
@@ -96,7 +96,9 @@ Public Class CalculationTests
                          EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
                          main.KG_R3_HR.Text = ""
                          main.KG_R3_HK.Text = ""
-                         AssertFields(main, "KG_HR=271 KG_HK=3")
+                         AssertFields(main, "KG_HR=271 KG_HK=3 KG_SCHRANK3er=1")
+                         main.KG_3er.Text = ""
+                         AssertFields(main, "KG_SCHRANK3er=")
                          main.KG_R1_HK.Text = ""
                          main.KG_R2_HK.Text = "0"
                          AssertFields(main, "KG_R1_HK= KG_R1_HKL= KG_R2_HKL=0 KG_R2_HR=0 KG_HK=0")

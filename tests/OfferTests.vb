@@ -55,6 +55,9 @@ Public Class OfferTests
                          ' KG 308 m + EG 194 m of pipe; 40 + 20 m² of insulation.
                          Assert.Equal("502", summary.SUM_HR.Text)
                          Assert.Equal("60", summary.SUMME_DÄMMUNG.Text)
+                         ' A floor box that holds no number counts as 0 in its total.
+                         summary.KG_SCHRANK3er.Text = "x"
+                         Assert.Equal("1", summary.SUM_SCHRANK3er.Text)
                          Assert.Equal(21, list.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                          Assert.Equal("FH-1001|GC-20101|Heizrohr PE-RT 16x2 mm|502|m|200|3|A.01|auto", Row(list, "FH-1001"))
                          Assert.Equal("FH-1101|GC-20111|Tackernadeln 40 mm|1506|St|300|6|A.02|auto", Row(list, "FH-1101"))
