@@ -8,6 +8,18 @@ Public Class CalculationTests
         main.getTextboxByString(floor & "_R" & room & "_B").Text = width
     End Sub
 
+    ''' <summary>
+    ''' Starts the program, picks Tackersystem and enters KG rooms 1 to 3 at 100, 150 and 200 mm.
+    ''' </summary>
+    Friend Shared Function StartWithThreeTackerRooms(Optional kunde As String = "DE_GC") As MiveLix.FRM_BERECHNUNG
+        Dim main = UiThread.StartMain("TRUE", kunde)
+        main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
+        EnterRoom(main, "KG", 1, "5", "4", "100 mm")
+        EnterRoom(main, "KG", 2, "4", "3", "150 mm")
+        EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
+        Return main
+    End Function
+
     Friend Shared Function Field(main As MiveLix.FRM_BERECHNUNG, name As String) As String
         Return main.getTextboxByString(name).Text
     End Function
@@ -22,11 +34,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub TackerFloorGivesRoomsTotalsMaterialsManifoldsAndStrips()
         UiThread.Run(Sub()
-                         Dim main = UiThread.StartMain("TRUE", "DE_GC")
-                         main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
-                         EnterRoom(main, "KG", 1, "5", "4", "100 mm")
-                         EnterRoom(main, "KG", 2, "4", "3", "150 mm")
-                         EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
+                         Dim main = StartWithThreeTackerRooms()
                          ' Pipe is area times the spacing factor (9.7, 6.4, 4.9), rounded up;
                          ' circuits come from pipe / 120 above 120 m, else from area / 25.26.
                          AssertFields(main, "KG_R1_QM=20 KG_R1_HR=194 KG_R1_HK=2 KG_R1_HKL=97 " &
@@ -89,11 +97,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub ClearedRoomsAndManifoldsLeaveTheFloorTotalsAndNoCircuitsLeaveNoEndlessLength()
         UiThread.Run(Sub()
-                         Dim main = UiThread.StartMain("TRUE", "DE_GC")
-                         main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
-                         EnterRoom(main, "KG", 1, "5", "4", "100 mm")
-                         EnterRoom(main, "KG", 2, "4", "3", "150 mm")
-                         EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
+                         Dim main = StartWithThreeTackerRooms()
                          main.KG_R3_HR.Text = ""
                          main.KG_R3_HK.Text = ""
                          AssertFields(main, "KG_HR=271 KG_HK=3 KG_SCHRANK3er=1")

@@ -6,11 +6,7 @@ Public Class OfferTests
     ''' user would; returns the material list that the summary opens.
     ''' </summary>
     Friend Shared Function OpenOffer(Optional kunde As String = "DE_GC") As MiveLix.FRM_Materialaufstellung
-        Dim main = UiThread.StartMain("TRUE", kunde)
-        main.INPUT_SYSTEM.SelectedItem = "Tackersystem"
-        CalculationTests.EnterRoom(main, "KG", 1, "5", "4", "100 mm")
-        CalculationTests.EnterRoom(main, "KG", 2, "4", "3", "150 mm")
-        CalculationTests.EnterRoom(main, "KG", 3, "3", "2.5", "200 mm")
+        Dim main = CalculationTests.StartWithThreeTackerRooms(kunde)
         CalculationTests.EnterRoom(main, "EG", 1, "5", "4", "100 mm")
         main.INPUT_FILENAME.Text = IO.Path.Combine(IO.Path.GetTempPath(), "offer-" & Guid.NewGuid().ToString("N") & ".fml")
         main.BTN_ANGEBOT.PerformClick()
